@@ -1,0 +1,51 @@
+Option Strict Off
+Option Explicit On
+Imports VB = Microsoft.VisualBasic
+Friend Class frmImageFrame
+	Inherits System.Windows.Forms.Form
+    Public F_Name As String
+	Dim Init As Boolean
+
+	Private Sub frmImageFrame_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+		PictureBox1.Top = 0
+		PictureBox1.Left = 0
+		Init = True
+	End Sub
+
+	Private Sub frmImageFrame_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+		Dim Cancel As Boolean = eventArgs.Cancel
+		Dim UnloadMode As System.Windows.Forms.CloseReason = eventArgs.CloseReason
+		' Clears the picture; Cancel is written back unchanged, so closing proceeds.
+		PictureBox1.Image = Nothing
+		eventArgs.Cancel = Cancel
+	End Sub
+
+
+	Private Sub frmImageFrame_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
+        ' The cast assumes the parent set in the constructor; any other parent would throw here.
+        With CType(Me.MdiParent, frmMain)
+            .mnuFileSaveAs.Enabled = True
+            .mnuFilePrint.Enabled = True
+        End With
+	End Sub
+
+	Private Sub frmImageFrame_Deactivate(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Deactivate
+        With CType(Me.MdiParent, frmMain)
+            .mnuFileSaveAs.Enabled = False
+            .mnuFilePrint.Enabled = False
+        End With
+	End Sub
+
+	''' <summary>
+	''' Runs only on the first paint after Load; the AutoSize picture box then holds the picture's
+	''' size, which the form copies.
+	''' </summary>
+	Private Sub PictureBox1_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBox1.Paint
+        If Init Then
+            Me.Width = PictureBox1.Width
+            Me.Height = PictureBox1.Height
+            Init = False
+        End If
+	End Sub
+
+End Class
