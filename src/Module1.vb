@@ -16,19 +16,23 @@ Module Module1
     Public Const HelpFile As String = "CW-ToolsHelp_E.CHM"
 
     ''' <summary>
-    ''' Refresh paints the splash before Sleep, since no message loop runs yet. Sleep blocks this
-    ''' thread for one second.
+    ''' Refresh paints the splash before Sleep, since no message loop runs yet; DoEvents lets a host
+    ''' that shows windows through its event queue (Mono) map and paint it too. Sleep blocks this
+    ''' thread for one second, then frmMain runs as the main window.
     ''' </summary>
     Public Sub Main()
 
         ' スプラッシュの表示
         frmSplash.Show()
         frmSplash.Refresh()
+        Application.DoEvents()
 
         ' Mainフォームがあらわれないように
         ' スプラッシュフォームの表示は１秒まで
         System.Threading.Thread.Sleep(1000)
         frmSplash.Close()
+
+        Application.Run(frmMain)
     End Sub
 
     Public Sub ParseFileName(ByRef fname As String, ByRef FnStruct As FNStructType)

@@ -52,7 +52,7 @@ Module Module2
         Dim h As GCHandle = GCHandle.Alloc(cmdByte, GCHandleType.Pinned)
         Dim addr As Long = h.AddrOfPinnedObject().ToInt64()
         Dim rtn As Integer
-        rtn = Cx2Stat.CvGetCommandEX_(lPortNum, CInt(addr), dwCmdLen, rb, dwRetBuffSize)
+        rtn = Cx2Stat.CvGetCommandEX_(lPortNum, New IntPtr(addr), dwCmdLen, rb, dwRetBuffSize)
         h.Free()
         Return rtn
     End Function
@@ -1184,7 +1184,7 @@ Module Module2
         ar = 8
         cmd = SetCommandStr(CMD1, CMD2, ar)
         cmd = cmd + recNo.ToString("D8")
-        r = GetCommandByte(GetCvPort.CvPort, cmd, cmd.Length(), rxBuff, buffSize) <> 0
+        r = GetCommandByte(GetCvPort.CvPort, cmd, cmd.Length(), rxBuff, buffSize) > 0
         Return r
     End Function
 

@@ -384,13 +384,14 @@ onerr_mnuCtlWriteData_Click:
                 MsgBox("Initialize Error." + vbCrLf + _
                     "Please check the suitability of the printer and the application.")
             Else
-                If Cx2Stat.RegisterPrinterName(GetCvPort.CvPort, PrinterName(Printeridx)) <= 0 Then
+                If Cx2Stat.RegisterPrinterName(CvPort, PrinterName(Printeridx)) <= 0 Then
                     MsgBox("Initialize Error(internal)." + vbCrLf + _
                         "Please check the suitability of the printer and the application.")
                 Else
                     ' The stored port is replaced only when both initialising and registering
                     ' succeed. Otherwise the previous connection stays in use.
                     GetCvPort.CvPort = CvPort
+                    PrinterPortName = pPort
                 End If
             End If
         End If

@@ -25,7 +25,7 @@ Friend Class frmRibbonStatus
         If (len > 0) Then
             ' The last character of the returned length is dropped. Val reads only leading digits,
             ' so a non-numeric reply gives 0 and shows "Nothing".
-            i = CInt(Val(Left(s, len - 1)))
+            i = CInt(Val(Strings.Left(s, len - 1)))
             Select Case i
                 Case 200 : txtMediaSize.Text = "5x3.5"
                 Case 301 : txtMediaSize.Text = "6x4"
@@ -51,7 +51,7 @@ Friend Class frmRibbonStatus
             End If
 
             len = CvGetMediaLotNo(CvPort, buf2)
-            If (len >= 2 And Left(buf2, 2) = "ML") Then
+            If (len >= 2 And Strings.Left(buf2, 2) = "ML") Then
                 ' Skips the "ML" prefix and the final two characters: len 10 gives characters 3 to
                 ' 8. A len of 2 or 3 makes the length negative, which throws into the Catch.
                 txtRibbonLotNo.Text = Mid(buf2, 3, len - 4)

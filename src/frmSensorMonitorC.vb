@@ -196,7 +196,7 @@ End Function
 Private Function CalcHumid(ByRef SInfo As String) As Single
     ' 113 is field 13 and 14 is field 2, so humidity is derived from its own raw value plus the
     ' raw media temperature.
-    CalcHumid = CWConvertAD.CW_ConvHumidity(Val(Mid(SInfo, 113, 3)), Val(Mid(SInfo, 14, 3)))
+    CalcHumid = CX2ConvertAD.ConvHumidity(Val(Mid(SInfo, 113, 3)), Val(Mid(SInfo, 14, 3)))
 End Function
 
 Private Function ExtractionNomal(ByRef SInfo As String, ByRef n As Short) As Single

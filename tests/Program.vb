@@ -1,0 +1,110 @@
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs the program as Module1.Main starts it, on a UI thread of its own, against a stand-in
+''' printer state that the tests write, and answers the dialogs it opens: message boxes are read
+''' and closed, file dialogs get FileAnswer, the print dialog prints, and the printer choice takes
+''' PortAnswer.
+''' </summary>
+Friend Module Program
+    Public ReadOnly StateFile As String = Path.Combine(Path.GetTempPath(), "ds2tools-tests-printer.txt")
+    Public ReadOnly Messages As New List(Of String)
+    Public FileAnswer As String
+    Public PortAnswer As Integer
+
+    Private host As Control
+    Private mainForm As frmMain
+
+    ''' <summary>The running program's main window; starts the program when it is not running.</summary>
+    Public Function Main() As frmMain
+        If mainForm IsNot Nothing AndAlso Not mainForm.IsDisposed Then Return mainForm
+        mainForm = Nothing
+        If Not File.Exists(StateFile) Then WriteState()
+        Environment.SetEnvironmentVariable("DS2_PRINTER", StateFile)
+        Dim ready As New Threading.ManualResetEvent(False)
+        Dim ui As New Threading.Thread(Sub()
+                                 host = New Control()
+                                 host.CreateControl()
+                                 AddHandler Application.Idle, AddressOf FindMain
+                                 ready.Set()
+                                 Module1.Main()
+                                 RemoveHandler Application.Idle, AddressOf FindMain
+                             End Sub)
+        ui.SetApartmentState(Threading.ApartmentState.STA)
+        ui.IsBackground = True
+        ui.Start()
+        ready.WaitOne()
+        WaitFor(Function() mainForm IsNot Nothing)
+        Return mainForm
+    End Function
+
+    Private Sub FindMain(ByVal sender As Object, ByVal e As EventArgs)
+        If mainForm Is Nothing AndAlso Application.OpenForms.Count = 1 Then mainForm = Application.OpenForms.OfType(Of frmMain)().FirstOrDefault()
+    End Sub
+
+    ''' <summary>Runs action on the program's UI thread and answers its dialogs until it returns.</summary>
+    Public Sub Run(ByVal action As Action)
+        Dim done As IAsyncResult = host.BeginInvoke(action)
+        Do Until done.AsyncWaitHandle.WaitOne(50)
+            host.Invoke(New Action(AddressOf AnswerDialog))
+        Loop
+        host.EndInvoke(done)
+    End Sub
+
+    ''' <summary>Lets the program run, answering its dialogs, until condition holds (at most 60 s).</summary>
+    Public Sub WaitFor(ByVal condition As Func(Of Boolean))
+        Dim limit As Date = Now.AddSeconds(60)
+        Do Until host.Invoke(condition)
+            If Now > limit Then Throw New TimeoutException()
+            host.Invoke(New Action(AddressOf AnswerDialog))
+            Threading.Thread.Sleep(50)
+        Loop
+    End Sub
+
+    ''' <summary>The open form of type T of the running program.</summary>
+    Public Function OpenForm(Of T As Form)() As T
+        Return CType(host.Invoke(New Func(Of T)(Function() Application.OpenForms.OfType(Of T)().FirstOrDefault())), T)
+    End Function
+
+    Private Function Field(ByVal target As Object, ByVal name As String) As Object
+        Return target.GetType().GetField(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(target)
+    End Function
+
+    Private Sub AnswerDialog()
+        Dim dialog As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
+        If dialog Is Nothing Then Return
+        Select Case dialog.GetType().Name
+            Case "MessageBoxForm"
+                Messages.Add(CStr(Field(dialog, "msgbox_text")))
+                CType(Field(dialog, "buttons"), Button())(0).PerformClick()
+            Case "DialogForm"
+                Dim owner As Object = dialog.GetType().GetField("owner", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(dialog)
+                If TypeOf owner Is PrintDialog Then
+                    CType(Field(owner, "accept_button"), Button).PerformClick()
+                Else
+                    CType(Field(owner, "fileNameComboBox"), ComboBox).Text = FileAnswer
+                    CType(Field(owner, "openSaveButton"), Button).PerformClick()
+                End If
+            Case "frmPortSetting"
+                CType(dialog, frmPortSetting).Combo1.SelectedIndex = PortAnswer
+                CType(dialog, frmPortSetting).Command1.PerformClick()
+        End Select
+    End Sub
+
+    ''' <summary>Writes the stand-in printer's state: its shipped state with the given KEY=value lines over it.</summary>
+    Public Sub WriteState(ByVal ParamArray lines() As String)
+        Dim state As New List(Of String)(File.ReadAllLines(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "printer.txt")))
+        For Each line As String In lines
+            Dim key As String = line.Substring(0, line.IndexOf("="c) + 1)
+            state.RemoveAll(Function(l) l.StartsWith(key))
+            state.Add(line)
+        Next
+        File.WriteAllLines(StateFile, state)
+    End Sub
+
+    ''' <summary>The value under key in the stand-in printer's state, Nothing when it has none.</summary>
+    Public Function State(ByVal key As String) As String
+        Return File.ReadAllLines(StateFile).Where(Function(l) l.StartsWith(key & "=")).Select(Function(l) l.Substring(key.Length + 1)).FirstOrDefault()
+    End Function
+End Module
