@@ -46,11 +46,11 @@ Module Module1
         Dim A As Short
         Dim B As Short
         B = 0
-        ' A ends at the last "\" position, or 0 if there is none. For "C:\a\b.txt", A = 5, giving
-        ' path "C:\a\", name "b.txt" and type "txt".
+        ' A ends at the last directory separator ("\" on Windows), or 0 if there is none. For
+        ' "C:\a\b.txt", A = 5, giving path "C:\a\", name "b.txt" and type "txt".
         Do
             A = B
-            B = CShort(InStr(B + 1, fname, "\"))
+            B = CShort(InStr(B + 1, fname, IO.Path.DirectorySeparatorChar))
         Loop While B > 0
         FnStruct.path = Microsoft.VisualBasic.Left(fname, A)
         FnStruct.Name = Microsoft.VisualBasic.Right(fname, Len(fname) - A)

@@ -1,4 +1,3 @@
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
@@ -8,13 +7,14 @@
 ''' PortAnswer.
 ''' </summary>
 Friend Module Program
-    Public ReadOnly StateFile As String = Path.Combine(Path.GetTempPath(), "ds2tools-tests-printer.txt")
+    Public ReadOnly StateFile As String = Path.Combine(Path.GetTempPath(), "ds2tools-tests-" & Process.GetCurrentProcess().Id & ".txt")
     Public ReadOnly Messages As New List(Of String)
     Public FileAnswer As String
     Public PortAnswer As Integer
 
     Private host As Control
     Private mainForm As frmMain
+    Private ReadOnly answered As New Dictionary(Of Form, Date)
 
     ''' <summary>The running program's main window; starts the program when it is not running.</summary>
     Public Function Main() As frmMain
@@ -24,13 +24,13 @@ Friend Module Program
         Environment.SetEnvironmentVariable("DS2_PRINTER", StateFile)
         Dim ready As New Threading.ManualResetEvent(False)
         Dim ui As New Threading.Thread(Sub()
-                                 host = New Control()
-                                 host.CreateControl()
-                                 AddHandler Application.Idle, AddressOf FindMain
-                                 ready.Set()
-                                 Module1.Main()
-                                 RemoveHandler Application.Idle, AddressOf FindMain
-                             End Sub)
+                                           host = New Control()
+                                           host.CreateControl()
+                                           AddHandler Application.Idle, AddressOf FindMain
+                                           ready.Set()
+                                           Module1.Main()
+                                           RemoveHandler Application.Idle, AddressOf FindMain
+                                       End Sub)
         ui.SetApartmentState(Threading.ApartmentState.STA)
         ui.IsBackground = True
         ui.Start()
@@ -55,41 +55,54 @@ Friend Module Program
     ''' <summary>Lets the program run, answering its dialogs, until condition holds (at most 60 s).</summary>
     Public Sub WaitFor(ByVal condition As Func(Of Boolean))
         Dim limit As Date = Now.AddSeconds(60)
-        Do Until host.Invoke(condition)
+        Do Until CBool(host.Invoke(condition))
             If Now > limit Then Throw New TimeoutException()
             host.Invoke(New Action(AddressOf AnswerDialog))
             Threading.Thread.Sleep(50)
         Loop
     End Sub
 
-    ''' <summary>The open form of type T of the running program.</summary>
+    ''' <summary>The open form of type T of the running program, Nothing when there is none.</summary>
     Public Function OpenForm(Of T As Form)() As T
         Return CType(host.Invoke(New Func(Of T)(Function() Application.OpenForms.OfType(Of T)().FirstOrDefault())), T)
     End Function
 
     Private Function Field(ByVal target As Object, ByVal name As String) As Object
-        Return target.GetType().GetField(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(target)
+        Dim type As Type = target.GetType()
+        Do Until type.GetField(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic) IsNot Nothing
+            type = type.BaseType
+        Loop
+        Return type.GetField(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(target)
     End Function
 
+    ''' <summary>
+    ''' Answers the topmost modal dialog, again each second while it stays open. The answer is
+    ''' posted, not run here, so a dialog that it opens in turn does not hold up the caller.
+    ''' </summary>
     Private Sub AnswerDialog()
         Dim dialog As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
-        If dialog Is Nothing Then Return
+        If dialog Is Nothing OrElse (answered.ContainsKey(dialog) AndAlso Now < answered(dialog).AddSeconds(1)) Then Return
+        Dim first As Boolean = Not answered.ContainsKey(dialog)
+        answered(dialog) = Now
+        Dim answer As Action = Nothing
         Select Case dialog.GetType().Name
             Case "MessageBoxForm"
-                Messages.Add(CStr(Field(dialog, "msgbox_text")))
-                CType(Field(dialog, "buttons"), Button())(0).PerformClick()
+                If first Then Messages.Add(CStr(Field(dialog, "msgbox_text")))
+                answer = AddressOf CType(Field(dialog, "buttons"), Button())(0).PerformClick
             Case "DialogForm"
-                Dim owner As Object = dialog.GetType().GetField("owner", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(dialog)
+                Dim owner As Object = Field(dialog, "owner")
                 If TypeOf owner Is PrintDialog Then
-                    CType(Field(owner, "accept_button"), Button).PerformClick()
+                    answer = AddressOf CType(Field(owner, "accept_button"), Button).PerformClick
                 Else
-                    CType(Field(owner, "fileNameComboBox"), ComboBox).Text = FileAnswer
-                    CType(Field(owner, "openSaveButton"), Button).PerformClick()
+                    CType(owner, FileDialog).FileName = FileAnswer
+                    owner.GetType().BaseType.GetField("disable_form_closed_event", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(owner, True)
+                    answer = Sub() dialog.DialogResult = DialogResult.OK
                 End If
             Case "frmPortSetting"
                 CType(dialog, frmPortSetting).Combo1.SelectedIndex = PortAnswer
-                CType(dialog, frmPortSetting).Command1.PerformClick()
+                answer = AddressOf CType(dialog, frmPortSetting).Command1.PerformClick
         End Select
+        If answer IsNot Nothing Then host.BeginInvoke(answer)
     End Sub
 
     ''' <summary>Writes the stand-in printer's state: its shipped state with the given KEY=value lines over it.</summary>
