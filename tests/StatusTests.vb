@@ -36,8 +36,8 @@ Public Class StatusTests
 
     <Fact>
     Public Sub PrinterStatusNamesIdleAndCoverOpen()
-        Program.WriteState("STATUS=65537")
         Dim form As frmPrinterStatus = Open(Of frmPrinterStatus)(main.mnuPrinterStatus)
+        Program.WriteState("STATUS=65537")
         Assert.Equal("Idle", Shows(form.cmdGet, form.txtStatus))
         Program.WriteState("STATUS=131073")
         Assert.Equal("Cover Open", Shows(form.cmdGet, form.txtStatus))
