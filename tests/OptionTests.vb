@@ -175,15 +175,6 @@ Public Class OptionTests
     End Sub
 
     <Fact>
-    Public Sub UsbISerialFailedReadKeepsSetDisabled()
-        Program.WriteState()
-        Dim f As frmUseSerialNo = Open(Of frmUseSerialNo)(main.mnuOptionSetupUSBiSerial)
-        WithoutPrinter(AddressOf f.Button_Get.PerformClick)
-        Assert.Equal({"Printer not responding."}, Program.Messages)
-        Program.Run(Sub() Assert.False(f.Button_Set.Enabled))
-    End Sub
-
-    <Fact>
     Public Sub EndKeepModeGetSetupGet()
         Program.WriteState("END_KEEP_MODE=01")
         Dim f As frmSetupEndKeepMode = Open(Of frmSetupEndKeepMode)(main.mnuOptionSetupEndKeepMode)
@@ -201,12 +192,16 @@ Public Class OptionTests
     End Sub
 
     <Fact>
-    Public Sub EndKeepModeFailedReadKeepsSetupDisabled()
+    Public Sub UsbISerialAndEndKeepModeFailedReadsKeepSetupDisabled()
         Program.WriteState()
-        Dim f As frmSetupEndKeepMode = Open(Of frmSetupEndKeepMode)(main.mnuOptionSetupEndKeepMode)
-        WithoutPrinter(AddressOf f.Button_Get.PerformClick)
-        Assert.Equal({"Printer not responding"}, Program.Messages)
-        Program.Run(Sub() Assert.False(f.Button_Setup.Enabled))
+        Dim usb As frmUseSerialNo = Open(Of frmUseSerialNo)(main.mnuOptionSetupUSBiSerial)
+        Dim keep As frmSetupEndKeepMode = Open(Of frmSetupEndKeepMode)(main.mnuOptionSetupEndKeepMode)
+        WithoutPrinter(Sub()
+                           usb.Button_Get.PerformClick()
+                           keep.Button_Get.PerformClick()
+                       End Sub)
+        Assert.Equal({"Printer not responding.", "Printer not responding"}, Program.Messages)
+        Program.Run(Sub() Assert.False(usb.Button_Set.Enabled OrElse keep.Button_Setup.Enabled))
     End Sub
 
     <Fact>
