@@ -38,8 +38,10 @@ case "${1:-build}" in
         spooler
         dotnet build tests/DS2Tools.Tests.vbproj
         packages=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')
+        # -noshadow: Mono looks for libkernel32.so (the Sleep stand-in) beside the loaded assembly,
+        # which is a shadow copy elsewhere unless this is given.
         xvfb-run -a -s "-screen 0 1280x1024x24" mono "$packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe" \
-            tests/bin/Debug/net48/DS2Tools.Tests.dll ;;
+            tests/bin/Debug/net48/DS2Tools.Tests.dll -noshadow ;;
     start)
         spooler
         dotnet build src/DS2Tools.vbproj

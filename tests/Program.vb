@@ -39,8 +39,10 @@ Friend Module Program
         Return mainForm
     End Function
 
+    ''' <summary>Takes the main window once it is the only form shown (Mono keeps a hidden print status form open).</summary>
     Private Sub FindMain(ByVal sender As Object, ByVal e As EventArgs)
-        If mainForm Is Nothing AndAlso Application.OpenForms.Count = 1 Then mainForm = Application.OpenForms.OfType(Of frmMain)().FirstOrDefault()
+        Dim shown() As Form = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible).ToArray()
+        If mainForm Is Nothing AndAlso shown.Length = 1 Then mainForm = TryCast(shown(0), frmMain)
     End Sub
 
     ''' <summary>Runs action on the program's UI thread and answers its dialogs until it returns.</summary>
