@@ -3,8 +3,12 @@ Public Class StartTests
 
     <Fact>
     Public Sub StartConnectsToTheUsbQueueAndShowsTheMenus()
+        Dim running As frmMain = Program.Main()
+        Program.Run(Sub() running.Close())
         Program.WriteState()
+        Program.Messages.Clear()
         Dim main As frmMain = Program.Main()
+        Assert.NotSame(running, main)
         Assert.Empty(Program.Messages)
         Assert.Equal("USB001", GetCvPort.PrinterPortName)
         Assert.True(GetCvPort.CvPort >= 0)
