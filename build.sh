@@ -9,7 +9,7 @@ SUDO=""; [ "$(id -u)" = 0 ] || SUDO=sudo
 
 install() {
     local need=() p
-    for p in mono-runtime libmono-system-windows-forms4.0-cil libmono-system-windows-forms-datavisualization4.0a-cil \
+    for p in "$@" mono-runtime libmono-system-windows-forms4.0-cil libmono-system-windows-forms-datavisualization4.0a-cil \
              xvfb xauth gcc cups cups-client; do
         dpkg -s "$p" >/dev/null 2>&1 || need+=("$p")
     done
@@ -30,7 +30,9 @@ spooler() {
     printf '<values>\n<value name="Port"\ntype="string">USB001</value>\n</values>\n' | $SUDO tee "$key/values.xml" >/dev/null
 }
 
-install
+# The tests also need the facade assemblies (System.Runtime, netstandard) that xunit loads; Debian
+# ships them in mono-devel.
+if [ "${1:-}" = test ]; then install mono-devel; else install; fi
 case "${1:-build}" in
     build)
         dotnet build src/DS2Tools.vbproj ;;
