@@ -66,11 +66,11 @@ Public Module Cx2Stat
         Return text.Length
     End Function
 
-    Private Function ReadText(ByVal port As Integer, ByVal key As String, ByRef retBuf As String, ByVal suffix As String) As Integer
+    Private Function ReadText(ByVal port As Integer, ByVal key As String, ByRef retBuf As String, ByVal prefix As String, ByVal suffix As String) As Integer
         If Not IsOpen(port) Then Return -1
         Dim value As String = Nothing
         If Not LoadState().TryGetValue(key, value) Then Return -1
-        Return PutReply(retBuf, value & suffix, Integer.MaxValue)
+        Return PutReply(retBuf, prefix & value & suffix, Integer.MaxValue)
     End Function
 
     Private Function ReadNumber(ByVal port As Integer, ByVal key As String) As Integer
@@ -230,12 +230,12 @@ Public Module Cx2Stat
     ''' <summary>dpiIndex 0, 1, 2 = 300 dpi, 600 dpi, slow.</summary>
     Public Function GetColorDataVersionRes(ByVal port As Integer, ByRef retBuf As String, ByVal dpiIndex As Integer) As Integer
         If dpiIndex < 0 OrElse dpiIndex > 2 Then Return -1
-        Return ReadText(port, "CWD_VERSION_" & CwdIndexName(dpiIndex), retBuf, "")
+        Return ReadText(port, "CWD_VERSION_" & CwdIndexName(dpiIndex), retBuf, "", "")
     End Function
 
     Public Function GetColorDataChecksumRes(ByVal port As Integer, ByRef retBuf As String, ByVal dpiIndex As Integer) As Integer
         If dpiIndex < 0 OrElse dpiIndex > 2 Then Return -1
-        Return ReadText(port, "CWD_CHECKSUM_" & CwdIndexName(dpiIndex), retBuf, "")
+        Return ReadText(port, "CWD_CHECKSUM_" & CwdIndexName(dpiIndex), retBuf, "", "")
     End Function
 
     Public Function SetFirmwUpdateMode(ByVal port As Integer) As Boolean
@@ -336,7 +336,7 @@ Public Module Cx2Stat
 
     ''' <summary>The media code and a CR, both counted.</summary>
     Public Function CvGetMedia(ByVal port As Integer, ByRef retBuf As String) As Integer
-        Return ReadText(port, "MEDIA", retBuf, vbCr)
+        Return ReadText(port, "MEDIA", retBuf, "", vbCr)
     End Function
 
     Public Function CvGetMediaCounter(ByVal port As Integer) As Integer
@@ -345,10 +345,7 @@ Public Module Cx2Stat
 
     ''' <summary>"ML", the lot number, CR and NUL, all counted.</summary>
     Public Function CvGetMediaLotNo(ByVal port As Integer, ByRef retBuf As String) As Integer
-        If Not IsOpen(port) Then Return -1
-        Dim lot As String = Nothing
-        If Not LoadState().TryGetValue("MEDIA_LOT", lot) Then Return -1
-        Return PutReply(retBuf, "ML" & lot & vbCr & vbNullChar, Integer.MaxValue)
+        Return ReadText(port, "MEDIA_LOT", retBuf, "ML", vbCr & vbNullChar)
     End Function
 
     ''' <summary>COLOR_OFFSET: 8 hex digits, one byte each for yellow, magenta, cyan and OP.</summary>
