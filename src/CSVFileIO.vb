@@ -48,8 +48,7 @@ Public Class CSVFileIO
 
 		If fdlg.ShowDialog() = DialogResult.OK Then
             sCsvFilename = fdlg.FileName
-            _OpenCsvFile()
-			Return True
+            Return _OpenCsvFile()
 		End If
 		Return False
     End Function
@@ -106,9 +105,9 @@ L0:
             bWriteHeader2 = True
         End If
 
-        ' For example, 1234 ms is written as "1.234".
+        ' For example, 1234 ms is written as "1.234", with a point whatever the culture.
         Dim sec As Double = elapseMsec / 1000
-        sbuf = PREFIX2 & sec.ToString("0.000") & "," & recData.ContentsString()
+        sbuf = PREFIX2 & sec.ToString("0.000", Globalization.CultureInfo.InvariantCulture) & "," & recData.ContentsString()
         _Write(sbuf)
         Dim len As Integer = sbuf.Length
         Return len

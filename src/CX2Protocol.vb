@@ -130,7 +130,7 @@ Public Module CX2Protocol
     'Return Value for GUI Log Program
     Public Function Convert_StatusToString(ByVal uiStat As UInt32) As String
         Dim ret As String = "Unknown"
-        If uiStat = &H80000000 Then
+        If uiStat = &H80000000UI Then
             ret = "Error"
         Else
             ' Groups are tested by bit in this order, and the first group whose bit is set wins.
@@ -629,8 +629,8 @@ Public Module CX2Protocol
                                 cwdVersion600, ",", cwdCheckSum600.ToString, ",", _
                                 cwdVersionSlow, ",", cwdCheckSumSlow.ToString, ",", _
                                 headReg.ToString, ",", heatRank.ToString, ",", _
-                                (printPosOffset / 10).ToString("0.0"), ",", _
-                                (cutPosOffset / 10).ToString("0.0"), ",", _
+                                (printPosOffset / 10).ToString("0.0", Globalization.CultureInfo.InvariantCulture), ",", _
+                                (cutPosOffset / 10).ToString("0.0", Globalization.CultureInfo.InvariantCulture), ",", _
                                 gateTime.ToString, _
                                  ",0x", factoryGainR.ToString("X4"), ",", Val(factoryGainR >> 8).ToString, ",", Val(factoryGainR And &HFF).ToString, _
                                  ",0x", factoryGainG.ToString("X4"), ",", Val(factoryGainG >> 8).ToString, ",", Val(factoryGainG And &HFF).ToString, _
@@ -814,17 +814,17 @@ Public Module CX2Protocol
             Dim buf As String = String.Concat({recNo.ToString, ",", errCode.ToString, ",", printerSts.ToString, ",", errPosition.ToString, ",", elapsedTime.ToString, ",", _
                                  tagSerialNo.ToString("X16"), ",", mediaCode.ToString, ",", mediaType.ToString, ",", ribonLotNo, ",", mediaCapacity.ToString, ",", pageCount.ToString, ",", _
                                  ribonDiameter.ToString, ",", ribonDiameterLvFwd.ToString, ",", ribonDiameterLvRew.ToString, ",", _
-                                   CX2ConvertAD.ConvTemperature(headTemp).ToString("F2"), ",", headTemp.ToString, ",", CX2ConvertAD.ConvTemperature(mediaTemp).ToString("F2"), ",", mediaTemp.ToString, ",", _
+                                   CX2ConvertAD.ConvTemperature(headTemp).ToString("F2", Globalization.CultureInfo.InvariantCulture), ",", headTemp.ToString, ",", CX2ConvertAD.ConvTemperature(mediaTemp).ToString("F2", Globalization.CultureInfo.InvariantCulture), ",", mediaTemp.ToString, ",", _
                                    CX2ConvertAD.ConvHumidity(humidityTemp, mediaTemp).ToString, ",", humidityTemp.ToString, ",", _
-                                   CX2ConvertAD.ConvHeadVoltage(headVolt).ToString("F2"), ",", headVolt.ToString, ",", _
+                                   CX2ConvertAD.ConvHeadVoltage(headVolt).ToString("F2", Globalization.CultureInfo.InvariantCulture), ",", headVolt.ToString, ",", _
                                  headPosSens1.ToString, ",", headPosSens2.ToString, ",", ribonHomePosSens.ToString, ",", _
-                                   CX2ConvertAD.ConvVoltage50(ribonSensCenter).ToString("F2"), ",", ribonSensCenter.ToString, ",", CX2ConvertAD.ConvVoltage50(ribonSensRight).ToString("F2"), ",", ribonSensRight.ToString, ",", _
-                                 (ribonSensRed / 10).ToString, ",", (ribonSensGreen / 10).ToString, ",", (ribonSensBlue / 10).ToString, _
+                                   CX2ConvertAD.ConvVoltage50(ribonSensCenter).ToString("F2", Globalization.CultureInfo.InvariantCulture), ",", ribonSensCenter.ToString, ",", CX2ConvertAD.ConvVoltage50(ribonSensRight).ToString("F2", Globalization.CultureInfo.InvariantCulture), ",", ribonSensRight.ToString, ",", _
+                                 (ribonSensRed / 10).ToString(Globalization.CultureInfo.InvariantCulture), ",", (ribonSensGreen / 10).ToString(Globalization.CultureInfo.InvariantCulture), ",", (ribonSensBlue / 10).ToString(Globalization.CultureInfo.InvariantCulture), _
                                  ",0x", colorSensGainR.ToString("X4"), ",0x", colorSensGainG.ToString("X4"), ",0x", colorSensGainB.ToString("X4"), ",", _
-                                   CX2ConvertAD.ConvVoltage50(endSens).ToString("F2"), ",", endSens.ToString, ",", _
-                                   CX2ConvertAD.ConvVoltage50(sizeSens).ToString("F2"), ",", sizeSens.ToString, ",", _
-                                   CX2ConvertAD.ConvVoltage50(outSens).ToString("F2"), ",", outSens.ToString, ",", _
-                                   CX2ConvertAD.ConvVoltage33(markSens).ToString("F2"), ",", markSens.ToString, ",", _
+                                   CX2ConvertAD.ConvVoltage50(endSens).ToString("F2", Globalization.CultureInfo.InvariantCulture), ",", endSens.ToString, ",", _
+                                   CX2ConvertAD.ConvVoltage50(sizeSens).ToString("F2", Globalization.CultureInfo.InvariantCulture), ",", sizeSens.ToString, ",", _
+                                   CX2ConvertAD.ConvVoltage50(outSens).ToString("F2", Globalization.CultureInfo.InvariantCulture), ",", outSens.ToString, ",", _
+                                   CX2ConvertAD.ConvVoltage33(markSens).ToString("F2", Globalization.CultureInfo.InvariantCulture), ",", markSens.ToString, ",", _
                                       cutterHomePosLeft.ToString, ",", cutterHomePosRight.ToString, ",", breakSens.ToString, ",", coverSens.ToString, ",", dustBoxSens.ToString, ",", coolFunErrSignal.ToString, ",", _
                                 printResolution.ToString, ",", lifeCount.ToString, ",", paperPos.ToString, ",", ribonPos.ToString, ",", ribonTension.ToString, ",", motorDutyMain.ToString, ",", motorDutyRewind.ToString, ",", headPulseLife.ToString, ",", headDistanceLife.ToString, ",", _
                                  cutMotorLife.ToString, ",", headupMotorLife.ToString, ",", ribonTensionMotorLife.ToString, ",", ribonFwdMotorLife.ToString, ",", ribonRewMotorLife.ToString, ",", _
@@ -849,11 +849,11 @@ Public Module CX2Protocol
         Public Function ContentsStringShrink() As String
             Dim buf As String = String.Concat({recNo.ToString, ",", errCode.ToString, ",", printerSts.ToString, ",", _
                                 tagSerialNo.ToString("X16"), ",", mediaCode.ToString, ",", mediaType.ToString, ",", ribonLotNo, ",", mediaCapacity.ToString, ",", pageCount.ToString, ",", _
-                               CX2ConvertAD.ConvTemperature(headTemp).ToString, ",", CX2ConvertAD.ConvTemperature(mediaTemp).ToString, ",", _
-                                CX2ConvertAD.ConvHumidity(humidityTemp, mediaTemp).ToString, ",", CX2ConvertAD.ConvHeadVoltage(headVolt).ToString("F2"), ",", _
-                                CX2ConvertAD.ConvVoltage50(ribonSensCenter).ToString("F2"), ",", CX2ConvertAD.ConvVoltage50(ribonSensRight).ToString("F2"), ",", _
+                               CX2ConvertAD.ConvTemperature(headTemp).ToString(Globalization.CultureInfo.InvariantCulture), ",", CX2ConvertAD.ConvTemperature(mediaTemp).ToString(Globalization.CultureInfo.InvariantCulture), ",", _
+                                CX2ConvertAD.ConvHumidity(humidityTemp, mediaTemp).ToString, ",", CX2ConvertAD.ConvHeadVoltage(headVolt).ToString("F2", Globalization.CultureInfo.InvariantCulture), ",", _
+                                CX2ConvertAD.ConvVoltage50(ribonSensCenter).ToString("F2", Globalization.CultureInfo.InvariantCulture), ",", CX2ConvertAD.ConvVoltage50(ribonSensRight).ToString("F2", Globalization.CultureInfo.InvariantCulture), ",", _
                                 ribonSensRed.ToString, ",", ribonSensGreen.ToString, ",", ribonSensBlue.ToString, ",", _
-                                CX2ConvertAD.ConvVoltage50(endSens).ToString("F2"), ",", CX2ConvertAD.ConvVoltage50(sizeSens).ToString("F2"), ",", CX2ConvertAD.ConvVoltage50(outSens).ToString("F2"), ",", CX2ConvertAD.ConvVoltage33(markSens).ToString("F2"), ",", _
+                                CX2ConvertAD.ConvVoltage50(endSens).ToString("F2", Globalization.CultureInfo.InvariantCulture), ",", CX2ConvertAD.ConvVoltage50(sizeSens).ToString("F2", Globalization.CultureInfo.InvariantCulture), ",", CX2ConvertAD.ConvVoltage50(outSens).ToString("F2", Globalization.CultureInfo.InvariantCulture), ",", CX2ConvertAD.ConvVoltage33(markSens).ToString("F2", Globalization.CultureInfo.InvariantCulture), ",", _
                                 lifeCount.ToString, ","})
             Return buf
         End Function
@@ -867,9 +867,9 @@ Public Module CX2Protocol
             Dim pos As Integer = 0
             Dim size As Integer = 0
             size = 4
-            ' The record number takes 4 bytes but is read as Int16, so only its last two bytes are
-            ' kept, as a signed value: 00 00 00 2A gives 42, while 00 00 9C 40 gives -25536.
-            recNo = Convert_byteToInt16(msgData, pos, size)
+            ' The record number takes 4 bytes, all of them read: 00 00 00 2A gives 42 and
+            ' 00 00 9C 40 gives 40000.
+            recNo = Convert_byteToInt32(msgData, pos, size)
             pos = pos + size
             size = 4
             errCode = Convert_byteToUint32(msgData, pos, size)

@@ -74,7 +74,7 @@ Public Class DlgMonitorConfig
         If ind >= 0 Then
             'has $DATE
             today = Format(Now, "yyyyMMdd-HHmm")
-            tmp = tmp.Replace("$DATE", today)
+            tmp = Replace(tmp, "$DATE", today, Compare:=CompareMethod.Text)
         Else
             'does not have $DATE
             tmp = sFileName

@@ -61,9 +61,9 @@ Module Module1
     Public Function getArgument() As String()
         Dim tmpArray() As String
         Dim ret() As String
-        ' This splits on every space, so quoted arguments are not kept together. An empty command
-        ' line gives one empty element.
-        tmpArray = Split(Microsoft.VisualBasic.Command(), " ")
+        ' The arguments after the program's own name, split as the runtime splits them: a quoted
+        ' argument stays whole, without its quotes. An empty command line gives no element.
+        tmpArray = Environment.GetCommandLineArgs().Skip(1).ToArray()
         ret = CType(Microsoft.VisualBasic.Compatibility.VB6.CopyArray(tmpArray), String())
         Return ret
     End Function

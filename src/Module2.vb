@@ -391,10 +391,9 @@ Module Module2
         CMD2 = "HEAD_RESIST_RANK"
         ar = 8
         cmd = SetCommandStr(CMD1, CMD2, ar)
-        ' For nonzero values both branches give 8 characters, because D7 counts digits only and
-        ' the sign is extra. Example: 25 gives "00000025" and -25 gives "-0000025". Zero takes the
-        ' second branch and gives "0000000".
-        If rank > 0 Then
+        ' Both branches give 8 characters, because D7 counts digits only and the sign is extra.
+        ' Example: 25 gives "00000025", 0 gives "00000000" and -25 gives "-0000025".
+        If rank >= 0 Then
             cmd = cmd & rank.ToString("D8")
         Else
             cmd = cmd & rank.ToString("D7")
@@ -706,11 +705,13 @@ Module Module2
             MyReader.TextFieldType = FileIO.FieldType.Delimited
             MyReader.SetDelimiters(",")
             Dim currentRow As String()
+            Dim rowStart As Integer
 
             'Loop through all fields in the file.
             'If any lines are corrupt, report an error and stop.
             While Not MyReader.EndOfData
                 Try
+                    rowStart = fs
                     currentRow = MyReader.ReadFields()
                     Dim currentField As String
                     For Each currentField In currentRow
@@ -725,7 +726,7 @@ Module Module2
                     ' malformed one are not read, and nothing is sent.
                     Exit Function
                 Catch l_ex As Exception
-                    MsgBox("[Error] Illegal Data!! Index = " & fs & " DATA = " & currentRow(fs Mod 2560))
+                    MsgBox("[Error] Illegal Data!! Index = " & fs & " DATA = " & currentRow(fs - rowStart))
                     Exit Function
                 Finally
                 End Try
@@ -763,7 +764,7 @@ Module Module2
         Catch ex As Exception
         Finally
             '// 32バイト境界への拡張
-            j = fOfs Mod 32
+            j = (32 - fOfs Mod 32) Mod 32
             For i = fOfs To fOfs + j - 1 '// 不足分を0でクリア
                 datBuff(i) = 0
             Next i
@@ -797,11 +798,13 @@ Module Module2
             MyReader.TextFieldType = FileIO.FieldType.Delimited
             MyReader.SetDelimiters(",")
             Dim currentRow As String()
+            Dim rowStart As Integer
 
             'Loop through all fields in the file.
             'If any lines are corrupt, report an error and stop.
             While Not MyReader.EndOfData
                 Try
+                    rowStart = fs
                     currentRow = MyReader.ReadFields()
                     Dim currentField As String
                     For Each currentField In currentRow
@@ -814,14 +817,14 @@ Module Module2
                     MsgBox("Line " & ex.Message & "is not valid and will be skipped.")
                     Exit Function
                 Catch l_ex As Exception
-                    MsgBox("[Error] Illegal Data!! Index = " & fs & " DATA = " & currentRow(fs Mod 2560))
+                    MsgBox("[Error] Illegal Data!! Index = " & fs & " DATA = " & currentRow(fs - rowStart))
                     Exit Function
                 Finally
                 End Try
             End While
         End Using
         '// 32バイト境界への拡張
-        j = fs Mod 32
+        j = (32 - fs Mod 32) Mod 32
         For i = fs To fs + j - 1 '// 不足分を0でクリア
             data(i) = 0
         Next i
@@ -874,11 +877,13 @@ Module Module2
             MyReader.TextFieldType = FileIO.FieldType.Delimited
             MyReader.SetDelimiters(",")
             Dim currentRow As String()
+            Dim rowStart As Integer
 
             'Loop through all fields in the file.
             'If any lines are corrupt, report an error and stop.
             While Not MyReader.EndOfData
                 Try
+                    rowStart = fs
                     currentRow = MyReader.ReadFields()
                     Dim currentField As String
                     For Each currentField In currentRow
@@ -889,14 +894,14 @@ Module Module2
                     MsgBox("Line " & ex.Message & "is not valid and will be skipped.")
                     Exit Function
                 Catch l_ex As Exception
-                    MsgBox("[Error] Illegal Data!! Index = " & fs & " DATA = " & currentRow(fs Mod 2560))
+                    MsgBox("[Error] Illegal Data!! Index = " & fs & " DATA = " & currentRow(fs - rowStart))
                     Exit Function
                 Finally
                 End Try
             End While
         End Using
         '// 32バイト境界への拡張
-        j = fs Mod 32
+        j = (32 - fs Mod 32) Mod 32
         For i = fs To fs + j - 1 '// 不足分を0でクリア
             data(i) = 0
         Next i
@@ -956,19 +961,23 @@ Module Module2
         ' File number 1 is fixed, so FileOpen throws if number 1 is already open elsewhere. The
         ' file, together with its zero fill, has to fit in the 80001-element array.
         FileOpen(1, fname, OpenMode.Binary, OpenAccess.Read)
-        Dim size As Integer = LOF(1)
+        Try
+            Dim size As Integer = LOF(1)
 
-        For i = 0 To size - 1
-            ' FileGet into a Byte reads one byte per call, so the loop makes one call per byte of
-            ' the file.
-            FileGet(1, data(fs))
-            fs = fs + 1
+            For i = 0 To size - 1
+                ' FileGet into a Byte reads one byte per call, so the loop makes one call per byte
+                ' of the file.
+                FileGet(1, data(fs))
+                fs = fs + 1
 
-        Next i
-        FileClose(1)
+            Next i
+        Finally
+            ' Closed on an error too, such as a file too large for the array, so number 1 is free.
+            FileClose(1)
+        End Try
 
         '// 32バイト境界への拡張
-        j = fs Mod 32
+        j = (32 - fs Mod 32) Mod 32
         For i = fs To fs + j - 1 '// 不足分を0でクリア
             data(i) = 0
         Next i
@@ -990,11 +999,13 @@ Module Module2
             MyReader.TextFieldType = FileIO.FieldType.Delimited
             MyReader.SetDelimiters(",")
             Dim currentRow As String()
+            Dim rowStart As Integer
 
             'Loop through all fields in the file.
             'If any lines are corrupt, report an error and stop.
             While Not MyReader.EndOfData
                 Try
+                    rowStart = fs
                     currentRow = MyReader.ReadFields()
                     Dim currentField As String
                     For Each currentField In currentRow
@@ -1005,7 +1016,7 @@ Module Module2
                     MsgBox("Line " & ex.Message & "is not valid and will be skipped.")
                     Exit Function
                 Catch l_ex As Exception
-                    MsgBox("[Error] Illegal Data!! Index = " & fs & " DATA = " & currentRow(fs Mod 2560))
+                    MsgBox("[Error] Illegal Data!! Index = " & fs & " DATA = " & currentRow(fs - rowStart))
                     Exit Function
                 Finally
                 End Try
@@ -1039,7 +1050,7 @@ Module Module2
         Catch ex As Exception
         Finally
             '// 32バイト境界への拡張
-            j = fOfs Mod 32
+            j = (32 - fOfs Mod 32) Mod 32
             For i = fOfs To fOfs + j - 1 '// 不足分を0でクリア
                 datBuff(i) = 0
             Next i
@@ -1100,13 +1111,16 @@ Module Module2
         fs = 0
         ' File number 1 is fixed here too and must not be open elsewhere at the same time.
         FileOpen(1, fname, OpenMode.Binary, OpenAccess.Read)
-        Dim size As Integer = LOF(1)
+        Try
+            Dim size As Integer = LOF(1)
 
-        For i = 0 To size - 1
-            FileGet(1, data(fs))
-            fs = fs + 1
-        Next i
-        FileClose(1)
+            For i = 0 To size - 1
+                FileGet(1, data(fs))
+                fs = fs + 1
+            Next i
+        Finally
+            FileClose(1)
+        End Try
 
         '// 32バイト境界への拡張
         pad = 32 - fs Mod 32
@@ -1183,7 +1197,8 @@ Module Module2
         CMD2 = "ERR_LOG"
         ar = 8
         cmd = SetCommandStr(CMD1, CMD2, ar)
-        cmd = cmd + recNo.ToString("D8")
+        ' 8 characters either way, as in QueryStdLog: -1 gives "-0000001", 7 gives "00000007".
+        cmd = cmd + recNo.ToString(If(recNo < 0, "D7", "D8"))
         r = GetCommandByte(GetCvPort.CvPort, cmd, cmd.Length(), rxBuff, buffSize) > 0
         Return r
     End Function
@@ -1205,7 +1220,7 @@ Module Module2
             cmd = cmd + recNo.ToString("D8")
         End If
 
-        r = GetCommandByte(GetCvPort.CvPort, cmd, cmd.Length(), rxBuff, buffSize) <> 0
+        r = GetCommandByte(GetCvPort.CvPort, cmd, cmd.Length(), rxBuff, buffSize) > 0
         Return r
     End Function
     Public Function PRINTER_ERR_LOG_Enable() As Boolean
@@ -1241,7 +1256,7 @@ Module Module2
         Else
             cmd = cmd + recNo.ToString("D8")
         End If
-        r = GetCommandByte(GetCvPort.CvPort, cmd, cmd.Length(), rxBuff, buffSize) <> 0
+        r = GetCommandByte(GetCvPort.CvPort, cmd, cmd.Length(), rxBuff, buffSize) > 0
         Return r
     End Function
 

@@ -139,8 +139,8 @@ Public Class frmColorSensorAdjustment
     ''' <summary>
     ''' Reads the colour sensor gain once and shows it. Returns -1 if the read or parse fails, 0 if
     ''' the printer still reports status 2 during an adjust run, and 1 once the values have been
-    ''' written to the labels. The polling timer is stopped on entry, so a caller that wants more
-    ''' ticks must re-enable it.
+    ''' written to the labels. An adjust read stops the polling timer on entry, so a caller that
+    ''' wants more ticks must re-enable it; a plain read leaves a running poll alone.
     ''' </summary>
     Private Function GetAdjustResult(ByVal bWithAdjust As Boolean) As Integer
 
@@ -151,7 +151,7 @@ Public Class frmColorSensorAdjustment
         ' The buffer is sized to BUFFER_SIZE characters so that its length matches the size passed
         ' with it.
         sPrnResponse = New String(CChar(vbNullChar), BUFFER_SIZE)
-        Timer_PolColorSensResult.Enabled = False
+        If bWithAdjust Then Timer_PolColorSensResult.Enabled = False
 
         If PRINTER_MNT_RD_ColorSensGain(sPrnResponse, BUFFER_SIZE) < 0 Then
             Label_AdjColorSensStatus.Text = "Error"
@@ -266,11 +266,13 @@ Public Class frmColorSensorAdjustment
         Dim sPrnResponse As String = New String(CChar(vbNullChar), BUFFER_SIZE)
         Dim colorRibon As CX2Protocol.ColorRibonStatus
 
-        Timer_PolColorSensResult.Enabled = False
+        Timer_ColorRibonStatusResult.Enabled = False
 
         If PRINTER_MNT_RD_ColorRibonStatus(sPrnResponse, BUFFER_SIZE) < 0 Then
             Timer_ColorRibonStatusResult.Enabled = False
             Label_RibonStatus.Text = "Error"
+            Button_RibonStatus.Enabled = True
+            Button_MeasDiameter.Enabled = True
             MsgBox("Printer not responding")
             Exit Sub
         End If
@@ -278,6 +280,8 @@ Public Class frmColorSensorAdjustment
         If colorRibon.Parse(sPrnResponse) = False Then
             Timer_ColorRibonStatusResult.Enabled = False
             Label_RibonStatus.Text = "Error"
+            Button_RibonStatus.Enabled = True
+            Button_MeasDiameter.Enabled = True
             Exit Sub
         End If
 
@@ -313,9 +317,9 @@ Public Class frmColorSensorAdjustment
                     Label_RibonGainCoefB.Text = BEGIN_STR
                     Exit Sub
                 Else
-                    ' From count 2, each status-2 tick adds one, and the tick after the count
-                    ' reaches 31 gives up. That is about 30 polls of 100 ms plus the time each
-                    ' read takes.
+                    ' From count 2, each status-2 tick adds one and polls again, and the tick
+                    ' after the count reaches 31 gives up. That is about 30 polls of 100 ms plus
+                    ' the time each read takes.
                     If sPollCount > 30 Then
                         Label_RibonStatus.Text = "Timeout"
 
@@ -326,6 +330,7 @@ Public Class frmColorSensorAdjustment
                     Else
 
                         sPollCount = sPollCount + 1
+                        Timer_ColorRibonStatusResult.Enabled = True
                         Exit Sub
 
                     End If

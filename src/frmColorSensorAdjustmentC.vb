@@ -35,8 +35,6 @@ Public Class frmColorSensorAdjustmentC
             Button_AdjColorSens.Enabled = True
             Return
         End If
-        Label_AdjColorSensStatus.Text = "WRK"
-        Label_AdjColorSensStatus.Text = BEGIN_STR
         Label_AdjColorSensGate.Text = BEGIN_STR
         Label_RawR.Text = BEGIN_STR
         Label_RawG.Text = BEGIN_STR
@@ -50,6 +48,7 @@ Public Class frmColorSensorAdjustmentC
         Label_GainCoefR.Text = BEGIN_STR
         Label_GainCoefG.Text = BEGIN_STR
         Label_GainCoefB.Text = BEGIN_STR
+        Label_AdjColorSensStatus.Text = "WRK"
 
         Timer_PolColorSensResult.Enabled = True
         ' Resetting the counter after enabling the timer is fine, because a tick cannot be handled

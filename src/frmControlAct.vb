@@ -11,15 +11,20 @@ Public Class frmControlAct
         Dim sSendCmd As String
         Dim sType As String
         Dim sParam1, sParam2 As String
-        Dim stParam1, stParam2, stOpt As Integer
+        Dim stType, stParam1, stParam2, stOpt As Integer
 
-
-        sType = Integer.Parse(TextBox_Type.Text).ToString("00")
-        stParam1 = Integer.Parse(TextBox_Parameter1.Text)
+        ' Each field must be a whole number in its labelled range (option 0..99), or the command
+        ' would lose its fixed layout.
+        If Not (Integer.TryParse(TextBox_Type.Text, stType) And Integer.TryParse(TextBox_Parameter1.Text, stParam1) And _
+                Integer.TryParse(TextBox_Parameter2.Text, stParam2) And Integer.TryParse(TextBox_Option.Text, stOpt)) _
+            OrElse stType < 0 OrElse stType > 99 OrElse stParam1 < 0 OrElse stParam1 > 99 _
+            OrElse stParam2 < 0 OrElse stParam2 > 99999999 OrElse stOpt < 0 OrElse stOpt > 99 Then
+            MsgBox("Values are empty, or invalid values.")
+            GoTo END_SUB
+        End If
+        sType = stType.ToString("00")
         sParam1 = stParam1.ToString("00")
-        stParam2 = Integer.Parse(TextBox_Parameter2.Text)
         sParam2 = stParam2.ToString("00000000")
-        stOpt = Integer.Parse(TextBox_Option.Text)
 
         ' 14 characters: type(2), param1(2), param2(8), option(2). For example, 3, 7, 1234, 0
         ' gives "03070000123400".

@@ -299,6 +299,7 @@ FILE_ERR:
 
 FILE_ERR:
         MsgBox("FileOpen Error", , "DS2-Tools")
+        If writeFS IsNot Nothing Then writeFS.Close()
         FileClose(1)
 
     End Sub
@@ -414,6 +415,7 @@ FILE_ERR:
 
 FILE_ERR:
         MsgBox("FileOpen Error", , "DS2-Tools")
+        If writeFS IsNot Nothing Then writeFS.Close()
         FileClose(1)
 
     End Sub
@@ -445,11 +447,13 @@ FILE_ERR:
         frmMain.StatusStrip1.Update()
         Me.Update()
 
-        PRINTER_MNTW_DistortedCorrectionData(PathFileName)
+        If PRINTER_MNTW_DistortedCorrectionData(PathFileName) = True Then
+            FilePath2 = FnStruct.path
+        Else
+            MsgBox("Printer not responding")
+        End If
 
         frmMain.StatusStrip1.Items.Clear()
-
-        FilePath2 = FnStruct.path
 
         Exit Sub
 
@@ -497,8 +501,10 @@ FILE_ERR:
         Do
             GetLen = PRINTER_MNTR_DistortedCorrectionData(pageNum, ReadData, ReadData.Length)
 
-            ' Unlike the HCD read, a failed page ends the loop with no message.
+            ' As in the HCD read, a failed page stops the loop, and the pages already written
+            ' stay in the file.
             If GetLen < 0 Then
+                MsgBox("Printer not responding")
                 Exit Do
             End If
 
@@ -524,6 +530,7 @@ FILE_ERR:
 
 FILE_ERR:
         MsgBox("FileOpen Error", , "DS2-Tools")
+        If writeFS IsNot Nothing Then writeFS.Close()
         FileClose(1)
 
     End Sub
@@ -547,6 +554,7 @@ FILE_ERR:
 
         If (cor300 < 0) Or (cor600 < 0) Or (cor610 < 0) Then
             MsgBox("Invalid values.")
+            Exit Sub
         End If
 
         ' Resolutions are written in the order 300, 600, 610. The ElseIf chain stops at the first
@@ -712,6 +720,7 @@ FILE_ERR:
 
             If (p1_300 < 0) Or (p1_600 < 0) Or (p1_610 < 0) Then
                 MsgBox("Invalid values.(PRM1)")
+                Exit Sub
             End If
 
         Catch Excp As Exception
@@ -726,6 +735,7 @@ FILE_ERR:
 
             If (p2_300 < 0) Or (p2_600 < 0) Or (p2_610 < 0) Then
                 MsgBox("Invalid values.(PRM2)")
+                Exit Sub
             End If
 
         Catch Excp As Exception

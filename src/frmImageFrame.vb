@@ -38,12 +38,11 @@ Friend Class frmImageFrame
 
 	''' <summary>
 	''' Runs only on the first paint after Load; the AutoSize picture box then holds the picture's
-	''' size, which the form copies.
+	''' size, which the form's client area (inside its borders and title bar) copies.
 	''' </summary>
 	Private Sub PictureBox1_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBox1.Paint
         If Init Then
-            Me.Width = PictureBox1.Width
-            Me.Height = PictureBox1.Height
+            Me.ClientSize = PictureBox1.Size
             Init = False
         End If
 	End Sub

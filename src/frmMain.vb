@@ -241,9 +241,13 @@ onerr_mnuFileOpen_Click:
         Dim EMarginX As Single
         Dim EMarginY As Single
 
-        ' The active MDI child must be a frmImageFrame holding an image; any other child, or none,
-        ' fails here.
-        draw = ActiveMdiChild
+        ' The active MDI child must be a frmImageFrame holding an image; with any other child, or
+        ' none, the print job is cancelled.
+        draw = TryCast(ActiveMdiChild, frmImageFrame)
+        If draw Is Nothing OrElse draw.PictureBox1.Image Is Nothing Then
+            e.Cancel = True
+            Exit Sub
+        End If
         picimg = draw.PictureBox1.Image
 
         ' The image is scaled to cover the whole page and centred. Whatever overhangs gets a
@@ -329,6 +333,7 @@ onerr_mnuFileOpen_Click:
         Exit Sub
 
 onerr_mnuCtlWriteData_Click:
+        StatusStrip1.Items.Clear()
         MsgBox("FileOpen Error")
         FileClose(1)
         Exit Sub

@@ -241,6 +241,8 @@ ExitSub:
                 If FileName = "" Then
                     Return
                 End If
+            Else
+                Return
             End If
         End With
 
@@ -275,6 +277,7 @@ FileOpenError:
 
     Private Sub cmdSave_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSave.Click
         Dim FileName As String
+        On Error GoTo FileSaveError
         With SaveFileDialog1
             .Title = "Save"
             .InitialDirectory = FilePath2
@@ -283,6 +286,8 @@ FileOpenError:
             If .ShowDialog() = Windows.Forms.DialogResult.OK Then
                 FileName = SaveFileDialog1.FileName
                 If FileName = "" Then Exit Sub
+            Else
+                Exit Sub
             End If
         End With
 
@@ -300,6 +305,11 @@ FileOpenError:
             End If
             FilePath2 = .path
         End With
+        Exit Sub
+
+FileSaveError:
+        MsgBox("FileOpen Error", MsgBoxStyle.OkOnly, "DS2-Tools")
+        FileClose(1)
     End Sub
 
 End Class

@@ -48,7 +48,7 @@ Public Class frmMotorAdjustment
                 Label_CorrValue.Text = "Error"
             Else
                 sBuf = Nothing
-                If iStatus >= 2 Then
+                If iStatus = 2 Then
                     sPollCount = sPollCount + 1
                     ' Polling stops after 151 ticks that still report 2 (adjusting).
                     If sPollCount > 150 Then
@@ -224,6 +224,7 @@ FileOpenError:
         Exit Sub
 FileOpenError:
         MsgBox("FileOpen Error", , "DS2-Tools")
+        If strm IsNot Nothing Then strm.Close()
         FileClose(1)
 
     End Sub

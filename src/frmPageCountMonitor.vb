@@ -223,10 +223,10 @@ Public Class frmPageCountMonitor
         interval = Me.TrackBar_SamplingHz.Value * 50
         Me.TextBox_SamplingRate.Text = interval.ToString & "ms"
 
-        ' An enabled Start button means monitoring is stopped. In that case only the displayed
-        ' text changes, and the timer interval is left as it is.
+        ' An enabled Start button means monitoring is stopped. In that case the interval is only
+        ' stored, and the next Start runs at it.
         If Me.Button_Start.Enabled = True Then
-            '--- Ignore ---
+            Me.Timer_Monitor.Interval = interval
             Exit Sub
         Else
             ' Monitor で利用中の場合...

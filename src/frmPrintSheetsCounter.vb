@@ -36,18 +36,21 @@ Friend Class frmPrintSheetsCounter
 	
     Private Sub cmdClearA_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdClearA.Click
 
+        Dim Count As Integer
         If Cx2Stat.CvSetClearCounterA(GetCvPort.CvPort) Then
-            ' The value read back after a clear is shown as returned, without the negative check
-            ' the Get handlers use.
-            labCounterA.Text = CStr(Cx2Stat.CvGetCounterA(GetCvPort.CvPort))
+            ' The value read back after a clear is checked as in the Get handlers.
+            Count = Cx2Stat.CvGetCounterA(GetCvPort.CvPort)
+            labCounterA.Text = If(Count >= 0, Count.ToString, "Error")
         Else
             MsgBox("Printer not responding")
         End If
     End Sub
 
     Private Sub cmdClearB_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdClearB.Click
+        Dim Count As Integer
         If Cx2Stat.CvSetClearCounterB(GetCvPort.CvPort) Then
-            labCounterB.Text = CStr(Cx2Stat.CvGetCounterB(GetCvPort.CvPort))
+            Count = Cx2Stat.CvGetCounterB(GetCvPort.CvPort)
+            labCounterB.Text = If(Count >= 0, Count.ToString, "Error")
         Else
             MsgBox("Printer not responding")
         End If
@@ -60,8 +63,10 @@ Friend Class frmPrintSheetsCounter
 	
     Private Sub cmdClearM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClearM.Click
         ' The label is only refreshed when the clear succeeds.
+        Dim Count As Integer
         If Cx2Stat.SetClearCounterM(GetCvPort.CvPort) Then
-            labCounterM.Text = CStr(Cx2Stat.GetCounterM(GetCvPort.CvPort))
+            Count = Cx2Stat.GetCounterM(GetCvPort.CvPort)
+            labCounterM.Text = If(Count >= 0, Count.ToString, "Error")
         Else
             MsgBox("Printer not responding")
         End If

@@ -142,11 +142,12 @@ Partial Public Class frmPrinterLog
                     If Not PRINTER_ERR_LOG_QueryDetailLog(j, sReceivedData, BUFFER_SIZE) Then
                         ' This teardown of the progress form (activate main, close progress,
                         ' re-enable main) is repeated on each exit path. On these two error paths
-                        ' the summary message is skipped.
+                        ' the file is closed and the summary message is skipped.
                         frmMain.Activate()
                         frmPrgBar.Close()
                         frmMain.Enabled = True
                         MsgBox("Error occurred in sending the query command.")
+                        cFileIo.Close()
                         GoTo exit_F
                     End If
 
@@ -156,6 +157,7 @@ Partial Public Class frmPrinterLog
                         frmPrgBar.Close()
                         frmMain.Enabled = True
                         MsgBox("Error occurred in parse message.")
+                        cFileIo.Close()
                         GoTo exit_F
                     End If
 

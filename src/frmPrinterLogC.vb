@@ -103,6 +103,7 @@ Public Class frmPrinterLogC
                     dlgProgress.Close()
                     frmMain.Enabled = True
                     MsgBox("Error in send log query command.")
+                    csv.Close()
                     GoTo ReleaseBuffer
                 End If
                 If stLogRecord.Parse(recBuf) = False Then
@@ -110,6 +111,7 @@ Public Class frmPrinterLogC
                     dlgProgress.Close()
                     frmMain.Enabled = True
                     MsgBox("Error in parse message.")
+                    csv.Close()
                     GoTo ReleaseBuffer
                 End If
 

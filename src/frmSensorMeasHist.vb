@@ -114,6 +114,7 @@ Friend Class frmSensorMeasHist
                             & "\" & Application.ProductName)
         LogFileName_W = GetSetting(My.Application.Info.Title, _
                             "Setting", "FileName", "color.csv")
+        txtLogFileName.Text = LogFileName_W
         If Not Directory.Exists(LogPathName) Then
             Directory.CreateDirectory(LogPathName)
         End If
@@ -412,9 +413,10 @@ err_handler:
     Private Sub TextBox1_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TextBox1.TextChanged
         If TextBox1.Text <> "" Then
             ' The offset is typed in records, and ×8 turns it into bytes. MaxLength 8 caps it at
-            ' 99999999 × 8 = 799999992, which still fits in UInt32. Non-digit text makes
-            ' Convert.ToUInt32 throw.
-            SetBeginAddress = CLng(Convert.ToUInt32(TextBox1.Text, 10)) * 8
+            ' 99999999 × 8 = 799999992, which still fits in UInt32. Text that is not a whole
+            ' number of records leaves the offset as it was.
+            Dim records As UInt32
+            If UInt32.TryParse(TextBox1.Text, records) Then SetBeginAddress = CLng(records) * 8
         Else
             SetBeginAddress = 0
         End If
@@ -424,7 +426,8 @@ err_handler:
         If TextBox2.Text <> "" Then
             ' Same conversion for the record count; empty text gives 0, which means read up to the
             ' buffer limit.
-            SetDataSize = CLng(Convert.ToUInt32(TextBox2.Text, 10)) * 8
+            Dim records As UInt32
+            If UInt32.TryParse(TextBox2.Text, records) Then SetDataSize = CLng(records) * 8
         Else
             SetDataSize = 0
         End If
@@ -552,20 +555,26 @@ err_handler:
 
 		If (TextFileOpen2(LogPathName2, _
 			txtLogFileName2.Text)) Then
-			While (sr.Peek <> -1)
-				
-				' The array grows by one element per CSV line; each line needs five numeric
-				' fields.
-				ReDim Preserve sd(i)
-				
-				dtmp = Split(sr.ReadLine, ",")
-				sd(i).time = CInt(dtmp(0))
-				sd(i).Red = CInt(dtmp(1))
-				sd(i).Green = CSng(dtmp(2))
-				sd(i).Bule = CSng(dtmp(3))
-				sd(i).RGBJudg = CSng(dtmp(4))
-				i += 1
-			End While
+			Try
+				While (sr.Peek <> -1)
+					
+					' The array grows by one element per CSV line; each line needs five numeric
+					' fields. A line without them ends the read, and the lines before it are
+					' plotted.
+					ReDim Preserve sd(i)
+					
+					dtmp = Split(sr.ReadLine, ",")
+					sd(i).time = CInt(dtmp(0))
+					sd(i).Red = CInt(dtmp(1))
+					sd(i).Green = CSng(dtmp(2))
+					sd(i).Bule = CSng(dtmp(3))
+					sd(i).RGBJudg = CSng(dtmp(4))
+					i += 1
+				End While
+			Catch ex As Exception
+				MessageBox.Show("[Error Message]" & vbCrLf & ex.Message, _
+					"Error", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+			End Try
 			
 			sr.Close()
 
@@ -804,7 +813,8 @@ err_handler:
 			End If
 			
 		Loop
-		Label4.Text = "Complete"
+		' A failed block read keeps the "Error" shown above.
+		If Result >= 0 Then Label4.Text = "Complete"
         ' The file is closed only if it was opened; resetting to 0 lets the next run open it
         ' again.
         If (bOpened = 1) Then
@@ -898,6 +908,7 @@ end_proc:
 
         ' data table clean
         stDt.Clear()
+        stDtGain.Clear()
         ' graph clean
         GraphBindData()
 

@@ -90,10 +90,11 @@ Partial Friend Class frmSensorMonitor
         cmdStop.Focus()
         DataInitialize("")
 
-        ' An empty box makes GetDirectoryName throw. A bare name gives an empty folder, so the log
-        ' path becomes "\" plus the name.
+        ' An empty box keeps the folder, which GetDirectoryName would reject; the log then cannot
+        ' open and is switched off. A bare name gives an empty folder, so the log path becomes "\"
+        ' plus the name.
         sFileName = System.IO.Path.GetFileName(TextBox_Filename.Text)
-        sFilePath = System.IO.Path.GetDirectoryName(TextBox_Filename.Text)
+        If TextBox_Filename.Text.Trim() <> "" Then sFilePath = System.IO.Path.GetDirectoryName(TextBox_Filename.Text)
 
         sStopWatch.Reset()
         sStopWatch.Start()
@@ -116,9 +117,10 @@ Partial Friend Class frmSensorMonitor
     Private Sub frmSensorMonitor_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Dim Cancel As Boolean = eventArgs.Cancel
         Dim UnloadMode As System.Windows.Forms.CloseReason = eventArgs.CloseReason
-        ' This stops further ticks once closing starts. Cancel is passed back unchanged, so the
-        ' close is never blocked here.
+        ' This stops further ticks once closing starts and closes an open log. Cancel is passed
+        ' back unchanged, so the close is never blocked here.
         Timer_Sampling.Enabled = False
+        CloseCsvFile()
 
         eventArgs.Cancel = Cancel
     End Sub
@@ -388,17 +390,17 @@ Partial Friend Class frmSensorMonitor
         If (valMaxMin > 0) Then
             If (valMaxMin > stPeakMaxMin) Then
                 stPeakMaxMin = valMaxMin
-                LabelPeakMinMax.Text = Format(stPeakMaxMin.ToString, "0.000")
+                LabelPeakMinMax.Text = Format(stPeakMaxMin, "0.000")
 
             End If
         End If
         stDataCount += 1
 
 
-        ' Both tables gain one row per sample, so the same indices are removed from each to keep
-        ' their X values paired. AcceptChanges then drops the deleted rows.
+        ' Both tables gain one row per sample, so the same oldest rows are removed from each to
+        ' keep their X values paired. AcceptChanges then drops the deleted rows.
         If stDt.Rows.Count > NumOfGraphData Then
-            For i As Integer = 1 To stDt.Rows.Count - NumOfGraphData
+            For i As Integer = 0 To stDt.Rows.Count - NumOfGraphData - 1
                 stDt.Rows(i).Delete()
                 stDtRatio.Rows(i).Delete()
             Next
@@ -477,13 +479,16 @@ Partial Friend Class frmSensorMonitor
         Dim val As Integer
 
         ' The trackbar range 1 to 20 maps to 50 to 1000 ms. The timer is restarted with the new
-        ' interval only while sampling runs, which is when Start is disabled.
+        ' interval while sampling runs, which is when Start is disabled; otherwise the interval is
+        ' stored for the next Start.
         val = TrackBarSamplingHz.Value * 50
         TextBoxSamplingRate.Text = val.ToString & "ms"
         If Not cmdStart.Enabled Then
             Timer_Sampling.Stop()
             Timer_Sampling.Interval = val
             Timer_Sampling.Start()
+        Else
+            Timer_Sampling.Interval = val
         End If
     End Sub
 
@@ -602,11 +607,11 @@ Partial Friend Class frmSensorMonitor
         ' as 12.345.
         sec = sStopWatch.ElapsedMilliseconds / 1000
         s = _
-        sec.ToString("F3") + "," + sPageCounter.ToString + "," + numPaperEnd.ToString("F2") + "," + numPaperMark.ToString("F2") + "," + _
-        numHeadTmperature.ToString("F2") + "," + numMediaTmperature.ToString("F2") + "," + numHeadVoltage.ToString("F2") + "," + numHumid.ToString("F2") + "," + _
-        numRibbonC.ToString("F2") + "," + numRibbonR.ToString("F2") + "," + RibonPanel + "," + _
-        numColorRedLevel.ToString + "," + numColorGreenLevel.ToString + "," + numColorBuleLevel.ToString("F2") + "," + _
-        stPeakR.ToString + "," + stPeakG.ToString + "," + stPeakB.ToString + "," + munRibonMaxMin.ToString + "," + _
+        sec.ToString("F3", Globalization.CultureInfo.InvariantCulture) + "," + sPageCounter.ToString + "," + numPaperEnd.ToString("F2", Globalization.CultureInfo.InvariantCulture) + "," + numPaperMark.ToString("F2", Globalization.CultureInfo.InvariantCulture) + "," + _
+        numHeadTmperature.ToString("F2", Globalization.CultureInfo.InvariantCulture) + "," + numMediaTmperature.ToString("F2", Globalization.CultureInfo.InvariantCulture) + "," + numHeadVoltage.ToString("F2", Globalization.CultureInfo.InvariantCulture) + "," + numHumid.ToString("F2", Globalization.CultureInfo.InvariantCulture) + "," + _
+        numRibbonC.ToString("F2", Globalization.CultureInfo.InvariantCulture) + "," + numRibbonR.ToString("F2", Globalization.CultureInfo.InvariantCulture) + "," + RibonPanel + "," + _
+        numColorRedLevel.ToString + "," + numColorGreenLevel.ToString + "," + numColorBuleLevel.ToString("F2", Globalization.CultureInfo.InvariantCulture) + "," + _
+        stPeakR.ToString + "," + stPeakG.ToString + "," + stPeakB.ToString + "," + munRibonMaxMin.ToString(Globalization.CultureInfo.InvariantCulture) + "," + _
         ""
         Return s
     End Function

@@ -124,8 +124,8 @@ Friend Class frmUseSerialNo
             pnp = Split(str1, "\\")
 
             ' A table match is only kept if the next record's fourth & field equals the printer
-            ' port name. Otherwise the search resets and goes on. If the loop ends right after a
-            ' match, that match is still shown.
+            ' port name. Otherwise, also for a record with fewer parts or fields, the search
+            ' resets and goes on. If the loop ends right after a match, that match is still shown.
             If find_flag = 0 Then
 
                 ' VenderID/ProductID/iSerialNumber まで　判定完了 
@@ -151,12 +151,15 @@ Friend Class frmUseSerialNo
                     Next idx2
                 End If
 
+            ElseIf pnp.Length < 3 Then
+                Disp_string = ""
+                find_flag = 0
             Else
 
                 pnp(2) = Replace(pnp(2), Chr(34), "")
                 dep = Split(pnp(2), "&")
 
-                If StrComp(dep(3), GetCvPort.PrinterPortName, CompareMethod.Text) = 0 Then
+                If dep.Length >= 4 AndAlso StrComp(dep(3), GetCvPort.PrinterPortName, CompareMethod.Text) = 0 Then
                     Exit For
                 Else
                     Disp_string = ""

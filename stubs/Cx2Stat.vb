@@ -37,8 +37,8 @@ Public Module Cx2Stat
 
     ''' <summary>The state value under key, "" when the state lacks it.</summary>
     Friend Function StateValue(ByVal key As String) As String
-        Dim value As String = ""
-        LoadState().TryGetValue(key, value)
+        Dim value As String = Nothing
+        If Not LoadState().TryGetValue(key, value) Then value = ""
         Return value
     End Function
 
@@ -211,10 +211,13 @@ Public Module Cx2Stat
         Return Store(port, item, BitConverter.ToString(data, 32, dataLen - 32).Replace("-", ""))
     End Function
 
-    ''' <summary>Colour data: the 16-bit sum of the bytes received becomes the checksum of all three tables.</summary>
+    ''' <summary>
+    ''' Colour data: the 16-bit sum of the bytes received becomes the checksum of all three tables;
+    ''' their number is kept as CWD_SIZE.
+    ''' </summary>
     Public Function CvSetColorDataWrite(ByVal port As Integer, ByVal data() As Byte, ByVal dataLen As Integer) As Boolean
         Dim sum As String = Sum16(data, dataLen)
-        Return Store(port, "CWD_CHECKSUM_300", sum, "CWD_CHECKSUM_600", sum, "CWD_CHECKSUM_SLOW", sum)
+        Return Store(port, "CWD_CHECKSUM_300", sum, "CWD_CHECKSUM_600", sum, "CWD_CHECKSUM_SLOW", sum, "CWD_SIZE", dataLen.ToString())
     End Function
 
     Public Function SetColorDataVersion(ByVal port As Integer, ByVal version As String, ByVal versionLen As Integer) As Boolean

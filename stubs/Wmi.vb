@@ -1,6 +1,7 @@
 ' Stand-in for WMI (GetObject("winmgmts:...")), which is not here. The program's own GetObject is
 ' bound before the Visual Basic runtime's; it answers the "winmgmts:" moniker with a service whose
-' ExecQuery lists the stand-in printer's USB device and, after it, its print-port child, from the
+' ExecQuery lists the other USB devices named in the state (USB_OTHER_DEVICES, device ids split
+' by ";"), then the stand-in printer's USB device and, after it, its print-port child, from the
 ' state of the printer stand-in (stubs/Cx2Stat.vb).
 Module Wmi
     Public Function GetObject(ByVal PathName As String) As Object
@@ -16,6 +17,9 @@ Public Class WmiService
         If query.IndexOf("Win32_USBControllerDevice", StringComparison.OrdinalIgnoreCase) < 0 Then Return records
         Dim instance As String = Cx2Stat.StateValue("SERIAL_NUMBER")
         If Cx2Stat.StateValue("USB_ISERI_SET") <> "01" Then instance = "6&1B2C3D4E&0&1"
+        For Each other As String In Cx2Stat.StateValue("USB_OTHER_DEVICES").Split({";"c}, StringSplitOptions.RemoveEmptyEntries)
+            records.Add(New WmiRecord(other))
+        Next
         records.Add(New WmiRecord("USB\\" & Cx2Stat.StateValue("USB_ID") & "\\" & instance))
         records.Add(New WmiRecord("USBPRINT\\PHOTO_PRINTER\\7&2C3D4E5F&0&" & Cx2Stat.ConnectedPort))
         Return records

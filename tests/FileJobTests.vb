@@ -49,6 +49,7 @@ Public Class FileJobTests
         Assert.Equal({"SENDING!"}, shown)
         Assert.Equal("TEST01.CWD", Program.State("CWD_VERSION_SLOW"))
         Assert.Equal(sum, Program.State("CWD_CHECKSUM_300"))
+        Assert.Equal("128", Program.State("CWD_SIZE"))
         Assert.Equal(folder, Module1.FilePath2)
 
         Program.Run(Sub() main.mnuVersionChk.PerformClick())
@@ -108,7 +109,7 @@ Public Class FileJobTests
 
     <Fact>
     Public Sub OpenBmpAndJpgEachInItsWindowAndPrintTheActiveOne()
-        Using picture As New System.Drawing.Bitmap(40, 30)
+        Using picture As New System.Drawing.Bitmap(240, 180)
             picture.Save(folder & "a.bmp", System.Drawing.Imaging.ImageFormat.Bmp)
             picture.Save(folder & "b.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
         End Using
@@ -120,8 +121,10 @@ Public Class FileJobTests
         Program.Run(Sub()
                         Dim frames = Application.OpenForms.OfType(Of frmImageFrame)()
                         Assert.Equal({"a.bmp", "b.jpg"}, frames.Select(Function(f) f.Text))
-                        Assert.All(frames, Sub(f) Assert.Equal(New System.Drawing.Size(40, 30), f.PictureBox1.Image.Size))
+                        Assert.All(frames, Sub(f) Assert.Equal(New System.Drawing.Size(240, 180), f.PictureBox1.Image.Size))
                     End Sub)
+        ' After its first paint each window shows the whole picture inside its borders.
+        Program.WaitFor(Function() Application.OpenForms.OfType(Of frmImageFrame)().All(Function(f) f.ClientSize = New System.Drawing.Size(240, 180)))
         Assert.Equal(folder, Module1.FilePath1)
         Program.WaitFor(Function() main.mnuFilePrint.Enabled)
 
@@ -132,6 +135,16 @@ Public Class FileJobTests
                         queue = main.PrintDialog1.PrinterSettings.PrinterName
                     End Sub)
         Program.WaitFor(Function() CompletedJobs().Except(before).Any(Function(job) job.StartsWith(queue & "-")))
+        Assert.Empty(Program.Messages)
+    End Sub
+
+    <Fact>
+    Public Sub PrintWithAnotherWindowActivePrintsNothingAndFailsNot()
+        Program.Run(Sub() main.mnuPrinterStatus.PerformClick())
+        Program.Run(Sub()
+                        main.mnuFilePrint_Click(main.mnuFilePrint, EventArgs.Empty)
+                        Program.OpenForm(Of frmPrinterStatus)().Close()
+                    End Sub)
         Assert.Empty(Program.Messages)
     End Sub
 

@@ -172,6 +172,10 @@ Public Class OptionTests
             GetCvPort.PrinterPortName = port
         End Try
         Program.Run(Sub() Assert.Equal(" Not found target printer.", f.Label_ISerial.Text))
+        ' A printer of the same kind without a print port, then a device with a plain serial, come first.
+        Program.WriteState("USB_OTHER_DEVICES=USB\\VID_1343&PID_0009\\7C0000001;USB\\VID_0781&PID_5567\\4C530001")
+        f = Open(Of frmUseSerialNo)(main.mnuOptionSetupUSBiSerial, True)
+        Program.Run(Sub() Assert.Equal("5A1234567", f.Label_ISerial.Text))
     End Sub
 
     <Fact>

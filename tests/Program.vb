@@ -13,6 +13,7 @@ Friend Module Program
     Public PortAnswer As Integer
 
     Private host As Control
+    Private uiThread As Threading.Thread
     Private mainForm As frmMain
     Private ReadOnly answered As New Dictionary(Of Form, Date)
 
@@ -33,11 +34,20 @@ Friend Module Program
                                        End Sub)
         ui.SetApartmentState(Threading.ApartmentState.STA)
         ui.IsBackground = True
+        If uiThread Is Nothing Then AddHandler AppDomain.CurrentDomain.DomainUnload, AddressOf EndProgram
+        uiThread = ui
         ui.Start()
         ready.WaitOne()
         WaitFor(Function() mainForm IsNot Nothing)
         Return mainForm
     End Function
+
+    ''' <summary>Ends the program's UI thread before the test domain unloads, so the unload does not abort it mid-paint.</summary>
+    Private Sub EndProgram(ByVal sender As Object, ByVal e As EventArgs)
+        If Not host.IsHandleCreated Then Return
+        host.BeginInvoke(New Action(AddressOf Application.ExitThread))
+        uiThread.Join(10000)
+    End Sub
 
     ''' <summary>Takes the main window once it is the only form shown (Mono keeps a hidden print status form open).</summary>
     Private Sub FindMain(ByVal sender As Object, ByVal e As EventArgs)
