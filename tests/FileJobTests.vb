@@ -52,8 +52,7 @@ Public Class FileJobTests
         Assert.Equal("128", Program.State("CWD_SIZE"))
         Assert.Equal(folder, Module1.FilePath2)
 
-        Program.Run(Sub() main.mnuVersionChk.PerformClick())
-        Dim form As frmChecksum = Program.OpenForm(Of frmChecksum)()
+        Dim form As frmChecksum = Program.Open(Of frmChecksum)(main.mnuVersionChk)
         Program.Run(Sub()
                         form.Button_Get.PerformClick()
                         Dim pairs As String = sum.Substring(0, 2) & " " & sum.Substring(2) & " "
@@ -78,18 +77,14 @@ Public Class FileJobTests
     <Fact>
     Public Sub WithoutPrinterWriteAllDataAndFlashRomWriterSayNotRespondingAndSendNothing()
         Module1.FilePath2 = ""
-        Dim folderAfterWrite As String
-        Dim port As Integer = GetCvPort.CvPort
-        GetCvPort.CvPort = -1
-        Try
-            WriteFile("NOPRN.cwd", 64)
-            Program.Run(Sub() main.mnuCtlWriteData.PerformClick())
-            folderAfterWrite = Module1.FilePath2
-            WriteFile("ROM.s", 100)
-            Program.Run(Sub() main.mnuOptionFlashProgram.PerformClick())
-        Finally
-            GetCvPort.CvPort = port
-        End Try
+        Dim folderAfterWrite As String = Nothing
+        Program.WithoutPrinter(Sub()
+                                   WriteFile("NOPRN.cwd", 64)
+                                   main.mnuCtlWriteData.PerformClick()
+                                   folderAfterWrite = Module1.FilePath2
+                                   WriteFile("ROM.s", 100)
+                                   main.mnuOptionFlashProgram.PerformClick()
+                               End Sub)
         Assert.Equal({"Printer not responding", "Printer not responding"}, Program.Messages)
         Assert.Equal("", Program.State("CWD_VERSION_300"))
         Assert.Equal("0000", Program.State("CWD_CHECKSUM_300"))
@@ -219,8 +214,7 @@ Public Class FileJobTests
 
     <Fact>
     Public Sub AboutShowsTheNameAndVersion()
-        Program.Run(Sub() main.mnuHelpAbout.PerformClick())
-        Dim about As frmAbout = Program.OpenForm(Of frmAbout)()
+        Dim about As frmAbout = Program.Open(Of frmAbout)(main.mnuHelpAbout)
         Program.Run(Sub()
                         Assert.Equal({"About DS2-Tools", "DS2-Tools", "Version " & GetType(frmMain).Assembly.GetName().Version.ToString()},
                                      {about.Text, about.labTitle.Text, about.labVersion.Text})

@@ -15,13 +15,6 @@ Public Class OptionTests
         Program.Messages.Clear()
     End Sub
 
-    ''' <summary>Opens the form from its menu item, as a user does; a fresh instance when fresh is set.</summary>
-    Private Function Open(Of T As Form)(ByVal item As ToolStripMenuItem, Optional ByVal fresh As Boolean = False) As T
-        If fresh AndAlso Program.OpenForm(Of T)() IsNot Nothing Then Program.Run(Sub() Program.OpenForm(Of T)().Close())
-        Program.Run(Sub() item.PerformClick())
-        Return Program.OpenForm(Of T)()
-    End Function
-
     ''' <summary>Types text into box, then moves the focus on to the next control, as a user leaves the box.</summary>
     Private Sub TypeAndLeave(ByVal box As TextBox, ByVal text As String, ByVal nextControl As Control)
         box.FindForm().Activate()
@@ -31,21 +24,10 @@ Public Class OptionTests
         Application.DoEvents()
     End Sub
 
-    ''' <summary>Runs action on the UI thread with the printer gone, so that its reads and writes fail.</summary>
-    Private Sub WithoutPrinter(ByVal action As Action)
-        Dim port As Integer = GetCvPort.CvPort
-        GetCvPort.CvPort = -1
-        Try
-            Program.Run(action)
-        Finally
-            GetCvPort.CvPort = port
-        End Try
-    End Sub
-
     <Fact>
     Public Sub HeadRankGetSetupGet()
         Program.WriteState("HEAD_RANK=HR4000")
-        Dim f As frmSetupHeadRank = Open(Of frmSetupHeadRank)(main.mnuOptionSetupHeadRank)
+        Dim f As frmSetupHeadRank = Program.Open(Of frmSetupHeadRank)(main.mnuOptionSetupHeadRank)
         Program.Run(Sub()
                         f.cmdGet.PerformClick()
                         Assert.Equal("4000", f.Text1.Text)
@@ -62,7 +44,7 @@ Public Class OptionTests
     <Fact>
     Public Sub HeadRankIsHeldTo3600To4400AndAFailedReadClearsIt()
         Program.WriteState("HEAD_RANK=HR4000")
-        Dim f As frmSetupHeadRank = Open(Of frmSetupHeadRank)(main.mnuOptionSetupHeadRank)
+        Dim f As frmSetupHeadRank = Program.Open(Of frmSetupHeadRank)(main.mnuOptionSetupHeadRank)
         Program.Run(Sub()
                         TypeAndLeave(f.Text1, "5000", f.cmdGet)
                         Assert.Equal("4400", f.Text1.Text)
@@ -71,7 +53,7 @@ Public Class OptionTests
                         Assert.Equal("3600", f.Text1.Text)
                     End Sub)
         Assert.Equal("HR3600", Program.State("HEAD_RANK"))
-        WithoutPrinter(AddressOf f.cmdGet.PerformClick)
+        Program.WithoutPrinter(AddressOf f.cmdGet.PerformClick)
         Assert.Equal({"Printer not responding"}, Program.Messages)
         Program.Run(Sub() Assert.Equal("", f.Text1.Text))
     End Sub
@@ -79,7 +61,7 @@ Public Class OptionTests
     <Fact>
     Public Sub HeatRankGetSetupGet()
         Program.WriteState("HEAT_SETTING=HS013")
-        Dim f As frmSetupHeatRank = Open(Of frmSetupHeatRank)(main.mnuOptionSetupHeatRank)
+        Dim f As frmSetupHeatRank = Program.Open(Of frmSetupHeatRank)(main.mnuOptionSetupHeatRank)
         Program.Run(Sub()
                         f.cmdGet.PerformClick()
                         Assert.Equal("3", f.Combo1.Text)
@@ -96,12 +78,12 @@ Public Class OptionTests
     <Fact>
     Public Sub HeatRankOutOfRangeShows10AndAFailedReadClearsTheChoice()
         Program.WriteState("HEAT_SETTING=HS025")
-        Dim f As frmSetupHeatRank = Open(Of frmSetupHeatRank)(main.mnuOptionSetupHeatRank)
+        Dim f As frmSetupHeatRank = Program.Open(Of frmSetupHeatRank)(main.mnuOptionSetupHeatRank)
         Program.Run(Sub()
                         f.cmdGet.PerformClick()
                         Assert.Equal("10", f.Combo1.Text)
                     End Sub)
-        WithoutPrinter(AddressOf f.cmdGet.PerformClick)
+        Program.WithoutPrinter(AddressOf f.cmdGet.PerformClick)
         Assert.Equal({"Printer not responding"}, Program.Messages)
         Program.Run(Sub() Assert.Equal(-1, f.Combo1.SelectedIndex))
     End Sub
@@ -109,7 +91,7 @@ Public Class OptionTests
     <Fact>
     Public Sub PrinterSerialNoGetSetupGet()
         Program.WriteState("SERIAL_NUMBER=5A1234567")
-        Dim f As frmSetupSerialNo = Open(Of frmSetupSerialNo)(main.mnuOptionSetupPSerial)
+        Dim f As frmSetupSerialNo = Program.Open(Of frmSetupSerialNo)(main.mnuOptionSetupPSerial)
         Program.Run(Sub()
                         f.cmdGet.PerformClick()
                         Assert.Equal("5A1234567", f.txtSerialNo.Text)
@@ -126,8 +108,8 @@ Public Class OptionTests
     <Fact>
     Public Sub PrinterSerialNoFailedReadAndWriteAreReported()
         Program.WriteState("SERIAL_NUMBER=5A1234567")
-        Dim f As frmSetupSerialNo = Open(Of frmSetupSerialNo)(main.mnuOptionSetupPSerial)
-        WithoutPrinter(Sub()
+        Dim f As frmSetupSerialNo = Program.Open(Of frmSetupSerialNo)(main.mnuOptionSetupPSerial)
+        Program.WithoutPrinter(Sub()
                            f.txtSerialNo.Text = "7B7654321"
                            f.cmdSetup.PerformClick()
                            f.cmdGet.PerformClick()
@@ -140,7 +122,7 @@ Public Class OptionTests
     <Fact>
     Public Sub UsbISerialShowsTheDeviceAndGetSetupGet()
         Program.WriteState("USB_ID=VID_1343&PID_0009", "SERIAL_NUMBER=5A1234567", "USB_ISERI_SET=01")
-        Dim f As frmUseSerialNo = Open(Of frmUseSerialNo)(main.mnuOptionSetupUSBiSerial, True)
+        Dim f As frmUseSerialNo = Program.Open(Of frmUseSerialNo)(main.mnuOptionSetupUSBiSerial, True)
         Program.Run(Sub()
                         Assert.Equal({"1343", "0009", "5A1234567"}, {f.Label_VenderID.Text, f.Label_ProductID.Text, f.Label_ISerial.Text})
                         f.Button_Get.PerformClick()
@@ -158,30 +140,30 @@ Public Class OptionTests
     <Fact>
     Public Sub UsbISerialWithoutSerialOrKnownIdOrPortIsSaidSo()
         Program.WriteState("USB_ID=VID_1452&PID_8C01", "USB_ISERI_SET=00")
-        Dim f As frmUseSerialNo = Open(Of frmUseSerialNo)(main.mnuOptionSetupUSBiSerial, True)
+        Dim f As frmUseSerialNo = Program.Open(Of frmUseSerialNo)(main.mnuOptionSetupUSBiSerial, True)
         Program.Run(Sub() Assert.Equal({"1452", "8C01", "No iSerial number..."}, {f.Label_VenderID.Text, f.Label_ProductID.Text, f.Label_ISerial.Text}))
         Program.WriteState("USB_ID=VID_9999&PID_0001")
-        f = Open(Of frmUseSerialNo)(main.mnuOptionSetupUSBiSerial, True)
+        f = Program.Open(Of frmUseSerialNo)(main.mnuOptionSetupUSBiSerial, True)
         Program.Run(Sub() Assert.Equal({"", "", " Not found target printer."}, {f.Label_VenderID.Text, f.Label_ProductID.Text, f.Label_ISerial.Text}))
         Program.WriteState()
         Dim port As String = GetCvPort.PrinterPortName
         GetCvPort.PrinterPortName = "USB002"
         Try
-            f = Open(Of frmUseSerialNo)(main.mnuOptionSetupUSBiSerial, True)
+            f = Program.Open(Of frmUseSerialNo)(main.mnuOptionSetupUSBiSerial, True)
         Finally
             GetCvPort.PrinterPortName = port
         End Try
         Program.Run(Sub() Assert.Equal(" Not found target printer.", f.Label_ISerial.Text))
         ' A printer of the same kind without a print port, then a device with a plain serial, come first.
         Program.WriteState("USB_OTHER_DEVICES=USB\\VID_1343&PID_0009\\7C0000001;USB\\VID_0781&PID_5567\\4C530001")
-        f = Open(Of frmUseSerialNo)(main.mnuOptionSetupUSBiSerial, True)
+        f = Program.Open(Of frmUseSerialNo)(main.mnuOptionSetupUSBiSerial, True)
         Program.Run(Sub() Assert.Equal("5A1234567", f.Label_ISerial.Text))
     End Sub
 
     <Fact>
     Public Sub EndKeepModeGetSetupGet()
         Program.WriteState("END_KEEP_MODE=01")
-        Dim f As frmSetupEndKeepMode = Open(Of frmSetupEndKeepMode)(main.mnuOptionSetupEndKeepMode)
+        Dim f As frmSetupEndKeepMode = Program.Open(Of frmSetupEndKeepMode)(main.mnuOptionSetupEndKeepMode)
         Program.Run(Sub()
                         f.Button_Get.PerformClick()
                         Assert.Equal("Enable", f.ComboBox_SW.Text)
@@ -198,9 +180,9 @@ Public Class OptionTests
     <Fact>
     Public Sub UsbISerialAndEndKeepModeFailedReadsKeepSetupDisabled()
         Program.WriteState()
-        Dim usb As frmUseSerialNo = Open(Of frmUseSerialNo)(main.mnuOptionSetupUSBiSerial)
-        Dim keep As frmSetupEndKeepMode = Open(Of frmSetupEndKeepMode)(main.mnuOptionSetupEndKeepMode)
-        WithoutPrinter(Sub()
+        Dim usb As frmUseSerialNo = Program.Open(Of frmUseSerialNo)(main.mnuOptionSetupUSBiSerial)
+        Dim keep As frmSetupEndKeepMode = Program.Open(Of frmSetupEndKeepMode)(main.mnuOptionSetupEndKeepMode)
+        Program.WithoutPrinter(Sub()
                            usb.Button_Get.PerformClick()
                            keep.Button_Get.PerformClick()
                        End Sub)
@@ -211,7 +193,7 @@ Public Class OptionTests
     <Fact>
     Public Sub StandbyTimeGetSetupGet()
         Program.WriteState("STANDBY_TIME=0030")
-        Dim f As frmSetupStandbyMode = Open(Of frmSetupStandbyMode)(main.mnuOptionSetupStandbyTime)
+        Dim f As frmSetupStandbyMode = Program.Open(Of frmSetupStandbyMode)(main.mnuOptionSetupStandbyTime)
         Program.Run(Sub()
                         f.cmdGet.PerformClick()
                         Assert.Equal("30", f.txtStandbyTime.Text)
@@ -228,7 +210,7 @@ Public Class OptionTests
     <Fact>
     Public Sub StandbyTimeIsHeldTo0To9999()
         Program.WriteState("STANDBY_TIME=0030")
-        Dim f As frmSetupStandbyMode = Open(Of frmSetupStandbyMode)(main.mnuOptionSetupStandbyTime)
+        Dim f As frmSetupStandbyMode = Program.Open(Of frmSetupStandbyMode)(main.mnuOptionSetupStandbyTime)
         Program.Run(Sub()
                         TypeAndLeave(f.txtStandbyTime, "-3", f.cmdGet)
                         Assert.Equal("0", f.txtStandbyTime.Text)

@@ -25,17 +25,13 @@ Public Class PrinterLinkTests
 
     <Fact>
     Public Sub WithoutAPrinterReadsAreEmptyAndWritesFail()
-        Dim port As Integer = GetCvPort.CvPort
-        GetCvPort.CvPort = -1
-        Try
-            Assert.Equal("", Module2.PRINTER_MNTR_HeadRank())
-            Assert.Equal("", Module2.PRINTER_INFO_SerialNo())
-            Assert.Equal("", Module2.PRINTER_INFO_Sensor())
-            Assert.False(Module2.PRINTER_MNTW_HeadRank(4100))
-            Assert.False(Module2.PRINTER_ERR_LOG_QueryLog(0, New Byte(512) {}, 512))
-        Finally
-            GetCvPort.CvPort = port
-        End Try
+        Program.WithoutPrinter(Sub()
+                                   Assert.Equal("", Module2.PRINTER_MNTR_HeadRank())
+                                   Assert.Equal("", Module2.PRINTER_INFO_SerialNo())
+                                   Assert.Equal("", Module2.PRINTER_INFO_Sensor())
+                                   Assert.False(Module2.PRINTER_MNTW_HeadRank(4100))
+                                   Assert.False(Module2.PRINTER_ERR_LOG_QueryLog(0, New Byte(512) {}, 512))
+                               End Sub)
         Assert.Equal("HR4000", Program.State("HEAD_RANK"))
     End Sub
 

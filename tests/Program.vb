@@ -79,6 +79,24 @@ Friend Module Program
         Return CType(host.Invoke(New Func(Of T)(Function() Application.OpenForms.OfType(Of T)().FirstOrDefault())), T)
     End Function
 
+    ''' <summary>Opens the job's form from its menu item, as a user does; a fresh instance when fresh is set.</summary>
+    Public Function Open(Of T As Form)(ByVal item As ToolStripMenuItem, Optional ByVal fresh As Boolean = False) As T
+        If fresh AndAlso OpenForm(Of T)() IsNot Nothing Then Run(Sub() OpenForm(Of T)().Close())
+        Run(Sub() item.PerformClick())
+        Return OpenForm(Of T)()
+    End Function
+
+    ''' <summary>Runs action on the program's UI thread with the printer gone, so that its reads and writes fail.</summary>
+    Public Sub WithoutPrinter(ByVal action As Action)
+        Dim port As Integer = GetCvPort.CvPort
+        GetCvPort.CvPort = -1
+        Try
+            Run(action)
+        Finally
+            GetCvPort.CvPort = port
+        End Try
+    End Sub
+
     Private Function Field(ByVal target As Object, ByVal name As String) As Object
         Dim type As Type = target.GetType()
         Do Until type.GetField(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic) IsNot Nothing

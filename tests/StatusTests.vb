@@ -7,23 +7,6 @@ Public Class StatusTests
         Program.Messages.Clear()
     End Sub
 
-    ''' <summary>Starts the job from its menu item and returns its form.</summary>
-    Private Function Open(Of T As Form)(ByVal item As ToolStripMenuItem) As T
-        Program.Run(Sub() item.PerformClick())
-        Return Program.OpenForm(Of T)()
-    End Function
-
-    ''' <summary>Clicks button with the printer not connected.</summary>
-    Private Shared Sub ClickDisconnected(ByVal button As Button)
-        Dim port As Integer = GetCvPort.CvPort
-        GetCvPort.CvPort = -1
-        Try
-            Program.Run(Sub() button.PerformClick())
-        Finally
-            GetCvPort.CvPort = port
-        End Try
-    End Sub
-
     ''' <summary>Clicks button and returns what box then shows.</summary>
     Private Shared Function Shows(ByVal button As Button, ByVal box As Control) As String
         Dim text As String = Nothing
@@ -36,7 +19,7 @@ Public Class StatusTests
 
     <Fact>
     Public Sub PrinterStatusNamesIdleAndCoverOpen()
-        Dim form As frmPrinterStatus = Open(Of frmPrinterStatus)(main.mnuPrinterStatus)
+        Dim form As frmPrinterStatus = Program.Open(Of frmPrinterStatus)(main.mnuPrinterStatus)
         Program.WriteState("STATUS=65537")
         Assert.Equal("Idle", Shows(form.cmdGet, form.txtStatus))
         Program.WriteState("STATUS=131073")
@@ -46,7 +29,7 @@ Public Class StatusTests
     <Fact>
     Public Sub RomVersionShowsTheFirmwareVersion()
         Program.WriteState("FIRMWARE_VERSION=2.10")
-        Dim form As frmROMVersion = Open(Of frmROMVersion)(main.mnuROMVersion)
+        Dim form As frmROMVersion = Program.Open(Of frmROMVersion)(main.mnuROMVersion)
         Assert.Equal("2.10", Shows(form.cmdGet, form.txtVersion))
         Assert.Empty(Program.Messages)
     End Sub
@@ -54,7 +37,7 @@ Public Class StatusTests
     <Fact>
     Public Sub RibbonStatusShowsSizeCounterLotAndOffsets()
         Program.WriteState("MEDIA=301", "MEDIA_COUNTER=150", "MEDIA_LOT=AB1234", "COLOR_OFFSET=0B0C0D0E")
-        Dim form As frmRibbonStatus = Open(Of frmRibbonStatus)(main.mnuRibbonStatus)
+        Dim form As frmRibbonStatus = Program.Open(Of frmRibbonStatus)(main.mnuRibbonStatus)
         Program.Run(Sub()
                         form.cmdGet.PerformClick()
                         Assert.Equal({"6x4", "150", "AB1234", "1", "2", "3", "4"},
@@ -66,7 +49,7 @@ Public Class StatusTests
     <Fact>
     Public Sub PrintSheetsCounterGetsAndClearsTheCounters()
         Program.WriteState("COUNTER_L=500", "COUNTER_A=40", "COUNTER_B=30", "COUNTER_M=20", "COUNTER_MATTE=10")
-        Dim form As frmPrintSheetsCounter = Open(Of frmPrintSheetsCounter)(main.mnuOptionPrintSheetsCounter)
+        Dim form As frmPrintSheetsCounter = Program.Open(Of frmPrintSheetsCounter)(main.mnuOptionPrintSheetsCounter)
         Program.Run(Sub()
                         form.cmdGet.PerformClick()
                         form.Button1.PerformClick()
@@ -92,7 +75,7 @@ Public Class StatusTests
     <Fact>
     Public Sub RibbonCodesOutsideTheTableAndLowOffsets()
         Program.WriteState("MEDIA=0", "COLOR_OFFSET=070A0B00")
-        Dim form As frmRibbonStatus = Open(Of frmRibbonStatus)(main.mnuRibbonStatus)
+        Dim form As frmRibbonStatus = Program.Open(Of frmRibbonStatus)(main.mnuRibbonStatus)
         Program.Run(Sub()
                         form.cmdGet.PerformClick()
                         Assert.Equal({"Nothing", "-3", "0", "1", "-10"},
@@ -104,13 +87,13 @@ Public Class StatusTests
 
     <Fact>
     Public Sub WithoutAPrinterReadsShowErrorAndVersionAndClearsSayNotResponding()
-        Dim status As frmPrinterStatus = Open(Of frmPrinterStatus)(main.mnuPrinterStatus)
-        Dim rom As frmROMVersion = Open(Of frmROMVersion)(main.mnuROMVersion)
-        Dim ribbon As frmRibbonStatus = Open(Of frmRibbonStatus)(main.mnuRibbonStatus)
-        Dim counter As frmPrintSheetsCounter = Open(Of frmPrintSheetsCounter)(main.mnuOptionPrintSheetsCounter)
+        Dim status As frmPrinterStatus = Program.Open(Of frmPrinterStatus)(main.mnuPrinterStatus)
+        Dim rom As frmROMVersion = Program.Open(Of frmROMVersion)(main.mnuROMVersion)
+        Dim ribbon As frmRibbonStatus = Program.Open(Of frmRibbonStatus)(main.mnuRibbonStatus)
+        Dim counter As frmPrintSheetsCounter = Program.Open(Of frmPrintSheetsCounter)(main.mnuOptionPrintSheetsCounter)
         Program.Run(Sub() rom.cmdGet.PerformClick())
         For Each button As Button In {status.cmdGet, rom.cmdGet, ribbon.cmdGet, counter.cmdGet, counter.Button1, counter.cmdClearA, counter.cmdClearB, counter.cmdClearM}
-            ClickDisconnected(button)
+            Program.WithoutPrinter(AddressOf button.PerformClick)
         Next
         Assert.Equal(Enumerable.Repeat("Printer not responding", 4), Program.Messages)
         Program.Run(Sub()
