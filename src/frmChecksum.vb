@@ -4,7 +4,7 @@ Option Explicit On
 Friend Class frmChecksum
 	Inherits System.Windows.Forms.Form
 
-    Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Button_Get.Click
+    Private Sub Button_Get_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Button_Get.Click
 
         ' Blocks a second click while the printer is queried.
         Button_Get.Enabled = False

@@ -5,7 +5,7 @@ Public Class frmMotorAdjustment
 
     Private sPollCount As Integer
 
-    Private Sub Button_AdjColorSens_Click(sender As Object, e As EventArgs) Handles Button_AdjMotor.Click
+    Private Sub Button_AdjMotor_Click(sender As Object, e As EventArgs) Handles Button_AdjMotor.Click
         ' Both buttons stay disabled until polling ends, so a new adjustment or read cannot
         ' overlap it.
         Button_AdjMotor.Enabled = False

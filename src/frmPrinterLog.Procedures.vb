@@ -9,7 +9,7 @@ Partial Public Class frmPrinterLog
     End Enum
 
 
-    Private Sub frmPrinterLogC_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmPrinterLog_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ClearLogInfo("")
         ClearLogRecord("")

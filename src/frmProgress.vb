@@ -28,7 +28,7 @@ Public Class frmProgress
         Me.DialogResult = DialogResult.Abort
     End Sub
 
-    Private Sub WaitDialog_Closing( _
+    Private Sub frmProgress_Closing( _
             ByVal sender As Object, _
             ByVal e As System.ComponentModel.CancelEventArgs) _
             Handles MyBase.Closing

@@ -100,7 +100,7 @@ Friend Class frmSensorMeasHist
     Public Const cnJudgeUnknown As String = "Unknown"
     Private curPos As Integer
     Public stScale As Integer = 64000
-	Private Sub Form1_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+	Private Sub frmSensorMeasHist_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         txtPrinterName.Text = "CW-02"
         cmdStop.Enabled = False
         LogFileName_W = txtLogFileName.Text
@@ -485,7 +485,7 @@ err_handler:
 					LogFileName_W = Mid(.FileName, 2 + .FileName.LastIndexOf("\"), .FileName.Length)
 					txtLogFileName.Text = LogFileName_W
                     LogPathName = .FileName.Substring(0, .FileName.LastIndexOf("\"))
-					' These are the same keys that Form1_Load reads at startup.
+					' These are the same keys that frmSensorMeasHist_Load reads at startup.
 					SaveSetting(My.Application.Info.Title, "Setting", "FileName", LogFileName_W)
 					SaveSetting(My.Application.Info.Title, "Setting", "PathName", LogPathName)
 				End If

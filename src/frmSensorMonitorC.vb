@@ -33,7 +33,7 @@ Friend Class frmSensorMonitorC
 	dim sPollState as Integer
 
 	
-Private Sub frmSensorMonitor_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+Private Sub frmSensorMonitorC_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 
 	' Disabled while this window is open and re-enabled in FormClosed; keep both sides.
 	frmMain.mnuDevToolSensorMonitor.Enabled = False
@@ -70,7 +70,7 @@ Private Sub frmSensorMonitor_Load(ByVal eventSender As System.Object, ByVal even
 	
 End Sub
 	
-Private Sub cmdStart_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Button_Start.Click
+Private Sub Button_Start_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Button_Start.Click
 
 	Button_Start.enabled = false
 	Button_Stop.enabled = true
@@ -80,7 +80,7 @@ Private Sub cmdStart_Click(ByVal eventSender As System.Object, ByVal eventArgs A
 	
 End Sub
 	
-Private Sub cmdStop_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Button_Stop.Click
+Private Sub Button_Stop_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Button_Stop.Click
 	
 	Label_LED.BackColor = System.Drawing.Color.DarkGray
 	
@@ -95,7 +95,7 @@ End Sub
 ''' <summary>
 ''' Stops polling before the controls are disposed.
 ''' </summary>
-Private Sub frmSensorMonitor_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+Private Sub frmSensorMonitorC_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 	Dim Cancel As Boolean = eventArgs.Cancel
 	Dim UnloadMode As System.Windows.Forms.CloseReason = eventArgs.CloseReason
 

@@ -16,7 +16,7 @@ Friend Class frmUseSerialNo
     Const SERIAL_USE_STR As String = "Enable"
     Const SERIAL_NOT_USE_STR As String = "Disable"
 
-    Private Sub frmSetupSerialNo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmUseSerialNo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ComboBox_config.Items.Add(SERIAL_USE_STR)
         ComboBox_config.Items.Add(SERIAL_NOT_USE_STR)
