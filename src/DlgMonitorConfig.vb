@@ -15,7 +15,7 @@ Public Class DlgMonitorConfig
     Dim sFilePath As String
     Dim sFileName As String
 
-    Public Property IsRepeatTypeTime() As MonRepeatType
+    Public Property RepeatType() As MonRepeatType
         Get
             Return sRepeatType
         End Get

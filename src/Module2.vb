@@ -17,20 +17,20 @@ Module Module2
     ''' </summary>
     Private rb As String = New String(Chr(0), 512)
     Private Function SetCommandStr(ByRef s1 As String, ByRef s2 As String, ByRef ar As Integer) As String
-        Dim AbortReady As String
+        Dim header As String
 
         ' Header layout: ESC, "P", the group name padded to 6, the item name padded to 16, then an
         ' 8-character field. That is 32 characters in all while the names fit. PadRight never
         ' truncates, so a longer name would shift every later byte. Example: "MNT_WT", "MEDIA", 8
         ' gives ESC "P" "MNT_WT" "MEDIA" plus 11 spaces and "00000008".
-        AbortReady = Chr(ESC) & "P" & s1.PadRight(6, " "c) & s2.PadRight(16, " "c)
+        header = Chr(ESC) & "P" & s1.PadRight(6, " "c) & s2.PadRight(16, " "c)
 
         ' A negative ar leaves the last field as 8 spaces; reads without an argument and bare
         ' control commands pass -1. A value above 99999999 would print more than 8 digits.
         If ar < 0 Then
-            SetCommandStr = AbortReady & Space(8)
+            SetCommandStr = header & Space(8)
         Else
-            SetCommandStr = AbortReady & Format(ar, "00000000")
+            SetCommandStr = header & Format(ar, "00000000")
         End If
     End Function
 
@@ -445,25 +445,25 @@ Module Module2
         PRINTER_MNTW_Serial = r
     End Function
 
-    Public Function PRINTER_MNTW_ProductName(ByVal serial As String) As Boolean
-        Dim Len_serial As Integer
+    Public Function PRINTER_MNTW_ProductName(ByVal productName As String) As Boolean
+        Dim Len_productName As Integer
         Dim r As Boolean
         Dim CMD1, CMD2, cmd As String
         Dim ar As Integer
         Dim getLast As String
-        getLast = Right(serial, 1)
+        getLast = Right(productName, 1)
         If getLast = vbCr Then
-            Len_serial = Len(serial) - 1
+            Len_productName = Len(productName) - 1
         Else
-            Len_serial = Len(serial)
+            Len_productName = Len(productName)
         End If
         CMD1 = "MNT_WT"
         CMD2 = "PRDCT_NAME"
         ar = 16
         cmd = SetCommandStr(CMD1, CMD2, ar)
         ' Same rule with a limit of 16 characters: a longer name sends nothing and returns False.
-        If Len_serial < (17) Then
-            cmd = cmd & Left(serial, Len_serial) & vbCr & vbNullChar & Space(16 - Len_serial)
+        If Len_productName < (17) Then
+            cmd = cmd & Left(productName, Len_productName) & vbCr & vbNullChar & Space(16 - Len_productName)
             r = Cx2Stat.SetCommand(GetCvPort.CvPort, cmd, Len(cmd))
         End If
         PRINTER_MNTW_ProductName = r
@@ -493,25 +493,25 @@ Module Module2
         PRINTER_MNTW_HeadSerial = r
     End Function
 
-    Public Function PRINTER_MNTW_HeadLotNo(ByVal serial As String) As Boolean
-        Dim Len_serial As Integer
+    Public Function PRINTER_MNTW_HeadLotNo(ByVal lotNo As String) As Boolean
+        Dim Len_lotNo As Integer
         Dim r As Boolean
         Dim CMD1, CMD2, cmd As String
         Dim ar As Integer
         Dim getLast As String
-        getLast = Right(serial, 1)
+        getLast = Right(lotNo, 1)
         If getLast = vbCr Then
-            Len_serial = Len(serial) - 1
+            Len_lotNo = Len(lotNo) - 1
         Else
-            Len_serial = Len(serial)
+            Len_lotNo = Len(lotNo)
         End If
         CMD1 = "MNT_WT"
         CMD2 = "HEAD_LOT"
         ar = 16
         cmd = SetCommandStr(CMD1, CMD2, ar)
         ' A lot number longer than 16 characters sends nothing and returns False.
-        If Len_serial < (17) Then
-            cmd = cmd & Left(serial, Len_serial) & vbCr & vbNullChar & Space(16 - Len_serial)
+        If Len_lotNo < (17) Then
+            cmd = cmd & Left(lotNo, Len_lotNo) & vbCr & vbNullChar & Space(16 - Len_lotNo)
             r = Cx2Stat.SetCommand(GetCvPort.CvPort, cmd, Len(cmd))
         End If
         PRINTER_MNTW_HeadLotNo = r

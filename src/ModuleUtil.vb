@@ -9,8 +9,8 @@ Module ModuleUtil
     End Sub
 
     Public Function ConvertHexString(ByRef srcStr As String) As String
-        Dim dct As String
-        dct = ""
+        Dim retStr As String
+        retStr = ""
 
         If srcStr.ToUpper = "ERROR" Then
             Return srcStr
@@ -18,9 +18,9 @@ Module ModuleUtil
             ' Mid is 1-based, so "0A1B" becomes "0A 1B " with a trailing space, and an odd
             ' last digit stands alone.
             For ii As Integer = 1 To srcStr.Length Step 2
-                dct &= Mid(srcStr, ii, 2) & " "
+                retStr &= Mid(srcStr, ii, 2) & " "
             Next ii
-            Return dct
+            Return retStr
         End If
     End Function
 

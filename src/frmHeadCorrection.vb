@@ -236,7 +236,7 @@ FILE_ERR:
         Dim FS As New SaveFileDialog
         Dim ReadData(8192) As Byte
         Dim enc As System.Text.Encoding
-        Dim speed As Integer
+        Dim GetLen As Integer
         Dim temp As UShort
         Dim i As Integer
 
@@ -270,11 +270,11 @@ FILE_ERR:
         ' ReadData(8192) has 8193 elements, because the bound is the upper index, and that whole
         ' length is passed as the limit. The return value is used as a byte count, and a negative
         ' value means no reply.
-        speed = PRINTER_MNTR_DotResistanceData(ReadData, ReadData.Length)
+        GetLen = PRINTER_MNTR_DotResistanceData(ReadData, ReadData.Length)
 
-        If speed >= 0 Then
+        If GetLen >= 0 Then
             i = 0
-            While (i < speed)
+            While (i < GetLen)
                 ' Each value is two bytes with the low byte first. For example, bytes 34h and 12h
                 ' give 1234h, which is 4660. The largest value, 255 + 255*256 = 65535, still fits
                 ' in a UShort.
@@ -285,7 +285,7 @@ FILE_ERR:
                 i += 2
                 ' The comma goes only between values, so a line never ends with one. For example,
                 ' three values are written as "a,b,c".
-                If i < speed Then
+                If i < GetLen Then
                     writeFS.Write(Chr(&H2C))
                 End If
             End While

@@ -152,7 +152,7 @@ Friend Class frmMain
         ' ファイル・オープン
         '-----
         Dim FN As String
-        Dim Dummy As frmImageFrame
+        Dim imageFrame As frmImageFrame
         Dim FN_STRCT As FNStructType
 
         ' Any error, including an unreadable or unsupported image in Image.FromFile, exits
@@ -181,8 +181,8 @@ Friend Class frmMain
         '----
         ' Open 実行
         '----
-        Dummy = New frmImageFrame
-        With Dummy
+        imageFrame = New frmImageFrame
+        With imageFrame
             .F_Name = FN
             ' Type is compared in lower case only. A Type that matches neither branch still opens
             ' an empty frame with the default caption.
@@ -237,7 +237,7 @@ onerr_mnuFileOpen_Click:
         Dim draw As frmImageFrame
         Dim picimg As Image
         Dim fminx, fminy, frx, fry As Single
-        Dim AMinimumMargins As Single
+        Dim scaleFactor As Single
         Dim EMarginX As Single
         Dim EMarginY As Single
 
@@ -254,16 +254,16 @@ onerr_mnuFileOpen_Click:
         ' negative offset and is cut off. Example: page 850x1100, image 300x400. The height scale
         ' of 2.75 gives a width of 825, which is under 850, so the width scale of 2.833 is used
         ' instead. That draws 850x1133.3 at (0, -16.7).
-        AMinimumMargins = e.PageBounds.Height / picimg.Height
-        frx = picimg.Width * AMinimumMargins
-        fry = picimg.Height * AMinimumMargins
+        scaleFactor = e.PageBounds.Height / picimg.Height
+        frx = picimg.Width * scaleFactor
+        fry = picimg.Height * scaleFactor
 
         ' Fitting to height left the width short of the page, so the image is fitted to width
         ' instead. The height then overhangs.
         If frx < e.PageBounds.Width Then
-            AMinimumMargins = e.PageBounds.Width / picimg.Width
-            frx = picimg.Width * AMinimumMargins
-            fry = picimg.Height * AMinimumMargins
+            scaleFactor = e.PageBounds.Width / picimg.Width
+            frx = picimg.Width * scaleFactor
+            fry = picimg.Height * scaleFactor
         End If
         EMarginX = e.PageBounds.Width - frx
         EMarginY = e.PageBounds.Height - fry

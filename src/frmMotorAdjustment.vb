@@ -111,7 +111,7 @@ Public Class frmMotorAdjustment
     Private Sub cmdHCDWrite_Click(sender As Object, e As EventArgs) Handles cmdHCDWrite.Click
         On Error GoTo FileOpenError
         Dim FileNameW As String
-        Dim STR1 As FNStructType
+        Dim FnStruct As FNStructType
         With OpenFileDialog1
             .Title = "Write data"
             .InitialDirectory = FilePath2
@@ -127,7 +127,7 @@ Public Class frmMotorAdjustment
         End With
 
 
-        ParseFileName(FileNameW, STR1)
+        ParseFileName(FileNameW, FnStruct)
         With frmMain.StatusStrip1.Items
             .Add("SENDING!")
             ' These repaint calls let the status text show before the send blocks the UI thread.
@@ -137,7 +137,7 @@ Public Class frmMotorAdjustment
                 MsgBox("Printer not responding")
             Else
                 ' The folder is remembered only after a successful send.
-                FilePath2 = STR1.path
+                FilePath2 = FnStruct.path
             End If
             .Clear()
         End With

@@ -726,14 +726,14 @@ exit_F:
         monConfDialog.RepeatTime = sMonPrmRepeatTime
         ' This receives the full repeat type (Forever, Count or Time), and the value is read back
         ' unchanged on OK.
-        monConfDialog.IsRepeatTypeTime = sMonPrmRepeatType
+        monConfDialog.RepeatType = sMonPrmRepeatType
         monConfDialog.FilePath = sMonPrmFilepath
         monConfDialog.FileName = sMonPrmFilename
 
         If monConfDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
             sMonPrmInterval = monConfDialog.Interval
             sMonPrmRepeatTime = monConfDialog.RepeatTime
-            sMonPrmRepeatType = monConfDialog.IsRepeatTypeTime
+            sMonPrmRepeatType = monConfDialog.RepeatType
             sMonPrmFilepath = monConfDialog.FilePath
             sMonPrmFilename = monConfDialog.FileName
 

@@ -61,15 +61,15 @@ Friend Class frmRibbonStatus
 
             mt = CvGetMediaColorOffset(CvPort)
             If (mt <> -1) Then
-                cy = CByte((mt \ &H1000000) And &HFF)
+                y = CByte((mt \ &H1000000) And &HFF)
                 m = CByte((mt \ &H10000) And &HFF)
-                y = CByte((mt \ &H100) And &HFF)
+                cy = CByte((mt \ &H100) And &HFF)
                 OPoff = CByte(mt And &HFF)
                 ' Each byte is shown minus 10, done in Integer, so byte 7 shows as -3 rather than
                 ' overflowing.
-                txtOffsetYellow.Text = CStr(cy - 10)
+                txtOffsetYellow.Text = CStr(y - 10)
                 txtOffsetMagenta.Text = CStr(m - 10)
-                txtOffsetCyan.Text = CStr(y - 10)
+                txtOffsetCyan.Text = CStr(cy - 10)
                 txtOffsetOP.Text = CStr(OPoff - 10)
             Else
                 txtOffsetYellow.Text = "Error"

@@ -645,12 +645,12 @@ err_handler:
 
 	End Function
 	Private Sub cmdStart_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdStart.Click
-        Dim fname As String
+        Dim HostCmd As String
         Dim Result As Long
         Dim get_size As Integer
         Dim get_line_limit As Integer
 		Dim get_cnt As Integer
-		Dim Heder_info(4) As Integer
+		Dim recordValues(4) As Integer
         Dim ReadBuffer_ As Byte()
         
         If (txtBuffMax.Text <> "") Then
@@ -706,12 +706,12 @@ err_handler:
         Timer1.Enabled = True
 		
         ' A--->åÌ®tqx¢åÉG[ª
-        fname = "MNT_RDMEMORYDUMP_INFO "
+        HostCmd = "MNT_RDMEMORYDUMP_INFO "
 		
 		' CboÌR}h
-		fname = ChrW(27) & "P" & fname.PadRight(6 + 16, " ")
-		fname &= "00000000"
-		Result = Cx2Stat.CvGetCommandEX(CvPort, fname, Len(fname), ReadBuffer, BUFFER_SIZE)
+		HostCmd = ChrW(27) & "P" & HostCmd.PadRight(6 + 16, " ")
+		HostCmd &= "00000000"
+		Result = Cx2Stat.CvGetCommandEX(CvPort, HostCmd, Len(HostCmd), ReadBuffer, BUFFER_SIZE)
         ' Fewer than 16 characters means the two 8-character size fields read below are not both
         ' present.
         If (Result < 16) Then
@@ -740,15 +740,15 @@ err_handler:
 				GoTo end_proc
             End If
 
-            fname = "MNT_RDMEMORYDUMP_N    "
+            HostCmd = "MNT_RDMEMORYDUMP_N    "
             ' Same layout as SetCommandStr: ESC, "P", the 22-character command name, then three
             ' 8-character fields.
-            fname = ChrW(27) & "P" & fname.PadRight(6 + 16, " ")
+            HostCmd = ChrW(27) & "P" & HostCmd.PadRight(6 + 16, " ")
             ' The address field is the begin address as 8 upper-case hex digits, zero-padded on
             ' the left; e.g. &H0C7FE180 gives "0C7FE180".
-            fname &= "00000016" & Strings.Right("00000000" & Hex(Convert.ToUInt32(BeginAddress)), 8) & "00000FA0"
+            HostCmd &= "00000016" & Strings.Right("00000000" & Hex(Convert.ToUInt32(BeginAddress)), 8) & "00000FA0"
 				
-			Result = Module2.GetCommandByte(CvPort, fname, Len(fname), ReadBuffer_, BUFFER_SIZE)
+			Result = Module2.GetCommandByte(CvPort, HostCmd, Len(HostCmd), ReadBuffer_, BUFFER_SIZE)
 			
 			If (Result < 0) Then
                 MsgBox("読込みエラー")
@@ -768,14 +768,14 @@ err_handler:
 			Do
 				
 				Dim Color(2) As String
-				Dim cli As String = ""
+				Dim judge As String = ""
 				Dim getpos As Long
 				For getpos = 0 To 2
 					Color(getpos) = ReadBuffer_((get_cnt) + (getpos * 2)).ToString("X2")
 					Color(getpos) &= ReadBuffer_((get_cnt) + ((getpos * 2) + 1)).ToString("X2")
 				Next
 				get_cnt += 6
-				cli = ReadBuffer_(get_cnt).ToString("X2")
+				judge = ReadBuffer_(get_cnt).ToString("X2")
 				get_cnt += 2
 				' FFFF, FFFF, FFFF with judge FF marks the end of the history. That record is
 				' neither stored nor written, and it ends both loops through stop_flg.
@@ -783,22 +783,22 @@ err_handler:
 				If ((Color(0).ToUpper() = READ_END_DAT.ToString) And _
 					(Color(1).ToUpper() = READ_END_DAT.ToString) And _
 					(Color(2).ToUpper() = READ_END_DAT.ToString) And _
-					(cli = "FF")) Then
+					(judge = "FF")) Then
 					stop_flg = True
 					Exit Do
 				End If
 
 				For getpos = 0 To 2
-					Heder_info(getpos) = Convert.ToInt32(Color(getpos), 16)
+					recordValues(getpos) = Convert.ToInt32(Color(getpos), 16)
 				Next
-				Heder_info(3) = Convert.ToInt32(cli, 16)
+				recordValues(3) = Convert.ToInt32(judge, 16)
 
 				'ãÊ`FbNÌlðÏX·é
 				Application.DoEvents()
 
-				Call dataTableAppend(get_line, Heder_info)
+				Call dataTableAppend(get_line, recordValues)
 				If CheckBoxCsvFile.Checked Then
-					Call WriteToFile(get_line, Heder_info)
+					Call WriteToFile(get_line, recordValues)
 				End If
 				get_line = get_line + 1
 				' The record numbered get_line_limit is still stored before the read stops.

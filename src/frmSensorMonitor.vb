@@ -203,8 +203,8 @@ Partial Friend Class frmSensorMonitor
     End Sub
 
     Private Sub DataSubstitution(ByRef SInfo As String)
-        Dim RipponRedLevel As Integer
-        Dim RipponRedLevel_min As Integer
+        Dim RipponMaxLevel As Integer
+        Dim RipponMinLevel As Integer
         Dim RipponColor As String
         Dim RipponPanel As String
 
@@ -229,47 +229,47 @@ Partial Friend Class frmSensorMonitor
         numColorGreenLevel = ExtractionNomal(SInfo, 15)
         numColorBuleLevel = ExtractionNomal(SInfo, 16)
 
-        RipponRedLevel = 0
-        RipponRedLevel_min = 9999
+        RipponMaxLevel = 0
+        RipponMinLevel = 9999
         RipponColor = ""
         RipponPanel = ""
         RibonPanel = "---"
 
         ' These comparisons use <=, so on a tie the later colour wins. Equal red and blue levels
         ' make BUL the lowest channel.
-        If numColorRedLevel <= RipponRedLevel_min Then
-            RipponRedLevel_min = numColorRedLevel
+        If numColorRedLevel <= RipponMinLevel Then
+            RipponMinLevel = numColorRedLevel
             RipponColor = ("RED")
         End If
 
-        If numColorGreenLevel <= RipponRedLevel_min Then
-            RipponRedLevel_min = numColorGreenLevel
+        If numColorGreenLevel <= RipponMinLevel Then
+            RipponMinLevel = numColorGreenLevel
             RipponColor = ("GRE")
         End If
 
-        If numColorBuleLevel <= RipponRedLevel_min Then
-            RipponRedLevel_min = numColorBuleLevel
+        If numColorBuleLevel <= RipponMinLevel Then
+            RipponMinLevel = numColorBuleLevel
             RipponColor = ("BUL")
         End If
 
 
-        If numColorRedLevel >= RipponRedLevel Then
-            RipponRedLevel = numColorRedLevel
+        If numColorRedLevel >= RipponMaxLevel Then
+            RipponMaxLevel = numColorRedLevel
         End If
 
-        If numColorGreenLevel >= RipponRedLevel Then
-            RipponRedLevel = numColorGreenLevel
+        If numColorGreenLevel >= RipponMaxLevel Then
+            RipponMaxLevel = numColorGreenLevel
         End If
 
-        If numColorBuleLevel >= RipponRedLevel Then
-            RipponRedLevel = numColorBuleLevel
+        If numColorBuleLevel >= RipponMaxLevel Then
+            RipponMaxLevel = numColorBuleLevel
         End If
 
 
         ' A zero on either side stores 0 instead of dividing. GraphAddData only tracks the peak
         ' ratio for values above 0.
-        If Not (RipponRedLevel = 0) And Not (RipponRedLevel_min = 0) Then
-            munRibonMaxMin = RipponRedLevel / RipponRedLevel_min
+        If Not (RipponMaxLevel = 0) And Not (RipponMinLevel = 0) Then
+            munRibonMaxMin = RipponMaxLevel / RipponMinLevel
         Else
             munRibonMaxMin = 0
         End If
@@ -285,7 +285,7 @@ Partial Friend Class frmSensorMonitor
             ' a ratio under 3 the panel stays "---". The / operator divides as floating point, so
             ' a zero minimum gives Infinity here rather than an error. R=0, G=50, B=5 therefore
             ' still reads as C.
-            If (RipponRedLevel / RipponRedLevel_min) >= 3 Then
+            If (RipponMaxLevel / RipponMinLevel) >= 3 Then
                 If RipponColor = "RED" Then
                     RibonPanel = ("C")
                 ElseIf RipponColor = "GRE" Then
