@@ -632,9 +632,9 @@ Public Module CX2Protocol
                                 (printPosOffset / 10).ToString("0.0", Globalization.CultureInfo.InvariantCulture), ",", _
                                 (cutPosOffset / 10).ToString("0.0", Globalization.CultureInfo.InvariantCulture), ",", _
                                 gateTime.ToString, _
-                                 ",0x", factoryGainR.ToString("X4"), ",", Val(factoryGainR >> 8).ToString, ",", Val(factoryGainR And &HFF).ToString, _
-                                 ",0x", factoryGainG.ToString("X4"), ",", Val(factoryGainG >> 8).ToString, ",", Val(factoryGainG And &HFF).ToString, _
-                                 ",0x", factoryGainB.ToString("X4"), ",", Val(factoryGainB >> 8).ToString, ",", Val(factoryGainB And &HFF).ToString, _
+                                 ",0x", factoryGainR.ToString("X4"), ",", (factoryGainR >> 8).ToString, ",", (factoryGainR And &HFF).ToString, _
+                                 ",0x", factoryGainG.ToString("X4"), ",", (factoryGainG >> 8).ToString, ",", (factoryGainG And &HFF).ToString, _
+                                 ",0x", factoryGainB.ToString("X4"), ",", (factoryGainB >> 8).ToString, ",", (factoryGainB And &HFF).ToString, _
                                  ",", numOfRec.ToString, _
                                  ","})
             Return buf

@@ -50,9 +50,8 @@ Module Module2
         ' The array is pinned so its address stays fixed while the native call reads from it. It
         ' is unpinned as soon as the call returns.
         Dim h As GCHandle = GCHandle.Alloc(cmdByte, GCHandleType.Pinned)
-        Dim addr As Long = h.AddrOfPinnedObject().ToInt64()
         Dim rtn As Integer
-        rtn = Cx2Stat.CvGetCommandEX_(lPortNum, New IntPtr(addr), dwCmdLen, rb, dwRetBuffSize)
+        rtn = Cx2Stat.CvGetCommandEX_(lPortNum, h.AddrOfPinnedObject(), dwCmdLen, rb, dwRetBuffSize)
         h.Free()
         Return rtn
     End Function
@@ -325,7 +324,7 @@ Module Module2
         cmd = SetCommandStr(CMD1, CMD2, ar)
         cmd = cmd & "MT" & Format(c, "00000") & vbCr
         r = Cx2Stat.SetCommand(GetCvPort.CvPort, cmd, Len(cmd))
-        PRINTER_MNTW_Media = r <> 0
+        PRINTER_MNTW_Media = r
     End Function
 
     Public Function PRINTER_MNTW_CounterClear(ByVal c As String) As Boolean
@@ -339,7 +338,7 @@ Module Module2
         ' c is appended as given; the header declares 4 whatever its length.
         cmd = cmd & c & vbCr & vbNullChar
         r = Cx2Stat.SetCommand(GetCvPort.CvPort, cmd, Len(cmd))
-        PRINTER_MNTW_CounterClear = r <> 0
+        PRINTER_MNTW_CounterClear = r
     End Function
 
     Public Function PRINTER_MNTW_HeadRank(ByVal rank As Integer) As Boolean
@@ -354,7 +353,7 @@ Module Module2
         cmd = SetCommandStr(CMD1, CMD2, ar)
         cmd = cmd & "HR" & Format(rank, "0000") & vbCr & vbNullChar
         r = Cx2Stat.SetCommand(GetCvPort.CvPort, cmd, Len(cmd))
-        PRINTER_MNTW_HeadRank = r <> 0
+        PRINTER_MNTW_HeadRank = r
     End Function
 
     Public Function PRINTER_MNTW_HeadResistance(ByVal value As Integer) As Boolean
@@ -367,7 +366,7 @@ Module Module2
         cmd = SetCommandStr(CMD1, CMD2, ar)
         cmd = cmd & Format(value, "0000") & vbCr & vbNullChar
         r = Cx2Stat.SetCommand(GetCvPort.CvPort, cmd, Len(cmd))
-        PRINTER_MNTW_HeadResistance = r <> 0
+        PRINTER_MNTW_HeadResistance = r
     End Function
 
     Public Function PRINTER_MNTW_HeadInformationVersion(ByVal version As Integer) As Boolean
@@ -380,7 +379,7 @@ Module Module2
         cmd = SetCommandStr(CMD1, CMD2, ar)
         cmd = cmd & Format(version, "0000") & vbCr & vbNullChar
         r = Cx2Stat.SetCommand(GetCvPort.CvPort, cmd, Len(cmd))
-        PRINTER_MNTW_HeadInformationVersion = r <> 0
+        PRINTER_MNTW_HeadInformationVersion = r
     End Function
 
     Public Function PRINTER_MNTW_HeadResistanceRank(ByVal rank As Integer) As Boolean
@@ -401,7 +400,7 @@ Module Module2
 
         cmd = cmd & vbCr & vbNullChar
         r = Cx2Stat.SetCommand(GetCvPort.CvPort, cmd, Len(cmd))
-        PRINTER_MNTW_HeadResistanceRank = r <> 0
+        PRINTER_MNTW_HeadResistanceRank = r
     End Function
 
     Public Function PRINTER_MNTW_HElementNum(ByVal num As Integer) As Boolean
@@ -414,7 +413,7 @@ Module Module2
         cmd = SetCommandStr(CMD1, CMD2, ar)
         cmd = cmd & Format(num, "0000") & vbCr & vbNullChar
         r = Cx2Stat.SetCommand(GetCvPort.CvPort, cmd, Len(cmd))
-        PRINTER_MNTW_HElementNum = r <> 0
+        PRINTER_MNTW_HElementNum = r
     End Function
 
     Public Function PRINTER_MNTW_Serial(ByVal serial As String) As Boolean
@@ -529,7 +528,7 @@ Module Module2
         ' "HS007".
         cmd = cmd & "HS" & Format(rank, "000") & vbCr & vbNullChar & vbNullChar
         r = Cx2Stat.SetCommand(GetCvPort.CvPort, cmd, Len(cmd))
-        PRINTER_MNTW_HeatRank = r <> 0
+        PRINTER_MNTW_HeatRank = r
     End Function
 
     Public Function PRINTER_MNTW_Resolution(ByVal resolution As Integer) As Boolean
@@ -542,7 +541,7 @@ Module Module2
         cmd = SetCommandStr(CMD1, CMD2, ar)
         cmd = cmd & Format(resolution, "000") & vbCr & vbNullChar
         r = Cx2Stat.SetCommand(GetCvPort.CvPort, cmd, Len(cmd))
-        PRINTER_MNTW_Resolution = r <> 0
+        PRINTER_MNTW_Resolution = r
     End Function
 
     Public Function PRINTER_MNTW_PrintPosAdj(ByVal pos As Integer) As Boolean
@@ -563,7 +562,7 @@ Module Module2
             cmd = cmd & "PPA" & Format(pos, "+000") & vbCr
         End If
         r = Cx2Stat.SetCommand(GetCvPort.CvPort, cmd, Len(cmd))
-        PRINTER_MNTW_PrintPosAdj = r <> 0
+        PRINTER_MNTW_PrintPosAdj = r
     End Function
 
     Public Function PRINTER_MNTW_CutPosAdj(ByVal pos As Integer) As Boolean
@@ -581,7 +580,7 @@ Module Module2
             cmd = cmd & "CPA" & Format(pos, "+000") & vbCr
         End If
         r = Cx2Stat.SetCommand(GetCvPort.CvPort, cmd, Len(cmd))
-        PRINTER_MNTW_CutPosAdj = r <> 0
+        PRINTER_MNTW_CutPosAdj = r
     End Function
 
     Public Function PRINTER_MNTW_CenterPosAdj(ByVal pos As Integer) As Boolean
@@ -599,7 +598,7 @@ Module Module2
             cmd = cmd & "HCA" & Format(pos, "+000") & vbCr
         End If
         r = Cx2Stat.SetCommand(GetCvPort.CvPort, cmd, Len(cmd))
-        PRINTER_MNTW_CenterPosAdj = r <> 0
+        PRINTER_MNTW_CenterPosAdj = r
     End Function
 
     Public Function PRINTER_MNTW_HeadRegistCor(ByVal dens As Integer, ByVal rank As Integer) As Boolean
@@ -613,7 +612,7 @@ Module Module2
         ' dens and rank are sent back to back as four digits each; e.g. 12 and 3 give "00120003".
         cmd = cmd & Format(dens, "0000") & Format(rank, "0000") & vbCr & vbNullChar
         r = Cx2Stat.SetCommand(GetCvPort.CvPort, cmd, Len(cmd))
-        PRINTER_MNTW_HeadRegistCor = r <> 0
+        PRINTER_MNTW_HeadRegistCor = r
     End Function
 
     Public Function PRINTER_MNTR_HeadRegistCor(ByVal dens As Integer) As String
@@ -644,7 +643,7 @@ Module Module2
         cmd = SetCommandStr(CMD1, CMD2, ar)
         cmd = cmd & Format(dens, "0000") & Format(rank, "0000") & vbCr & vbNullChar
         r = Cx2Stat.SetCommand(GetCvPort.CvPort, cmd, Len(cmd))
-        PRINTER_MNTW_HeadRegistExt1Cor = r <> 0
+        PRINTER_MNTW_HeadRegistExt1Cor = r
     End Function
 
     Public Function PRINTER_MNTR_HeadRegistExt1Cor(ByVal dens As Integer) As String
@@ -674,7 +673,7 @@ Module Module2
         cmd = SetCommandStr(CMD1, CMD2, ar)
         cmd = cmd & Format(dens, "0000") & Format(rank, "0000") & vbCr & vbNullChar
         r = Cx2Stat.SetCommand(GetCvPort.CvPort, cmd, Len(cmd))
-        PRINTER_MNTW_HeadRegistExt2Cor = r <> 0
+        PRINTER_MNTW_HeadRegistExt2Cor = r
     End Function
 
     Public Function PRINTER_MNTR_HeadRegistExt2Cor(ByVal dens As Integer) As String
@@ -758,7 +757,7 @@ Module Module2
             For i = 0 To fs - 1
                 '// データ長毎のコピー
                 datBuff(fOfs) = CInt(((data(i) And 65280) / 256))
-                datBuff(fOfs + 1) = CInt(((data(i)) And 255) Mod 256)
+                datBuff(fOfs + 1) = ((data(i)) And 255) Mod 256
                 fOfs = fOfs + 2
             Next i
         Catch ex As Exception
@@ -1044,7 +1043,7 @@ Module Module2
             For i = 0 To fs - 1
                 '// データ長毎のコピー
                 datBuff(fOfs) = CInt(((data(i) And 65280) / 256))
-                datBuff(fOfs + 1) = CInt(((data(i)) And 255) Mod 256)
+                datBuff(fOfs + 1) = ((data(i)) And 255) Mod 256
                 fOfs = fOfs + 2
             Next i
         Catch ex As Exception
@@ -1146,7 +1145,7 @@ Module Module2
         ar = -1
         cmd = SetCommandStr(CMD1, CMD2, ar)
         r = Cx2Stat.SetCommand(GetCvPort.CvPort, cmd, Len(cmd))
-        Return r <> 0
+        Return r
     End Function
     Public Function PRINTER_MNT_RD_ColorSensGain(ByRef rxBuff As String, ByVal buffSize As Integer) As Integer
         Dim r As Integer
@@ -1170,7 +1169,7 @@ Module Module2
         ar = -1
         cmd = SetCommandStr(CMD1, CMD2, ar)
         r = Cx2Stat.SetCommand(GetCvPort.CvPort, cmd, Len(cmd))
-        Return r <> 0
+        Return r
     End Function
 
     Public Function PRINTER_MNT_RD_ColorRibonStatus(ByRef rxBuff As String, ByVal buffSize As Integer) As Integer
@@ -1233,7 +1232,7 @@ Module Module2
         cmd = SetCommandStr(CMD1, CMD2, ar)
         cmd = cmd + "80" + vbCr + vbNullChar
         r = Cx2Stat.SetCommand(GetCvPort.CvPort, cmd, Len(cmd))
-        Return r <> 0
+        Return r
     End Function
 
     Public Function PRINTER_ERR_LOG_QueryDetailLog(ByVal recNo As Integer, ByRef rxBuff As Byte(), ByVal buffSize As Integer) As Boolean
@@ -1269,7 +1268,7 @@ Module Module2
         ar = -1
         cmd = SetCommandStr(CMD1, CMD2, ar)
         r = Cx2Stat.SetCommand(GetCvPort.CvPort, cmd, Len(cmd))
-        Return r <> 0
+        Return r
     End Function
     Public Function PRINTER_CTRL_ControlActuator(ByRef msgBody As String) As Integer
         Dim r As Integer
@@ -1314,7 +1313,7 @@ Module Module2
         End If
         cmd = cmd + vbCr + vbNullChar
         r = Cx2Stat.SetCommand(GetCvPort.CvPort, cmd, Len(cmd))
-        Return r <> 0
+        Return r
     End Function
 
     Public Function PRINTER_MNT_RD_GetUSBiSerial(ByRef rxBuff As String, ByVal buffSize As Integer) As Integer
@@ -1344,7 +1343,7 @@ Module Module2
         ar = -1
         cmd = SetCommandStr(CMD1, CMD2, ar)
         r = Cx2Stat.SetCommand(GetCvPort.CvPort, cmd, Len(cmd))
-        Return r <> 0
+        Return r
     End Function
     Public Function PRINTER_MNT_RD_AdjustMotorResult(ByRef rxBuff As String, ByVal buffSize As Integer) As Integer
         Dim r As Integer
@@ -1377,7 +1376,7 @@ Module Module2
             cmd = cmd & wk.ToString("D4")
         End If
         r = Cx2Stat.SetCommand(GetCvPort.CvPort, cmd, Len(cmd))
-        Return r <> 0
+        Return r
     End Function
     Public Function PRINTER_MNT_RD_PanelPosition() As String
         Dim r As Long
@@ -1425,7 +1424,7 @@ Module Module2
         Else
             r = True
         End If
-        PRINTER_MNT_WT_StandbyTime = r <> 0
+        PRINTER_MNT_WT_StandbyTime = r
     End Function
 
     Public Function PRINTER_MNTR_MNT_RD_EndKeepMode() As String
@@ -1459,6 +1458,6 @@ Module Module2
             cmd = cmd & "00" + vbCr + vbNullChar
         End If
         r = Cx2Stat.SetCommand(GetCvPort.CvPort, cmd, Len(cmd))
-        PRINTER_MNT_WT_EndKeepMode = r <> 0
+        PRINTER_MNT_WT_EndKeepMode = r
     End Function
 End Module

@@ -8,7 +8,7 @@ Friend Class frmPortSetting
     Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
         ' List order matches PrinterName order, so this is the printer's position; with no
         ' printers it stores -1.
-        GetCvPort.Printeridx = CShort(Combo1.SelectedIndex)
+        GetCvPort.Printeridx = Combo1.SelectedIndex
 
         Me.Close()
 

@@ -746,7 +746,7 @@ err_handler:
             HostCmd = ChrW(27) & "P" & HostCmd.PadRight(6 + 16, " ")
             ' The address field is the begin address as 8 upper-case hex digits, zero-padded on
             ' the left; e.g. &H0C7FE180 gives "0C7FE180".
-            HostCmd &= "00000016" & Strings.Right("00000000" & Hex(Convert.ToUInt32(BeginAddress)), 8) & "00000FA0"
+            HostCmd &= "00000016" & Strings.Right("00000000" & Hex(BeginAddress), 8) & "00000FA0"
 				
 			Result = Module2.GetCommandByte(CvPort, HostCmd, Len(HostCmd), ReadBuffer_, BUFFER_SIZE)
 			
@@ -780,9 +780,9 @@ err_handler:
 				' FFFF, FFFF, FFFF with judge FF marks the end of the history. That record is
 				' neither stored nor written, and it ends both loops through stop_flg.
 				' ToString("X2") yields upper-case digits, so the text matches READ_END_DAT.
-				If ((Color(0).ToUpper() = READ_END_DAT.ToString) And _
-					(Color(1).ToUpper() = READ_END_DAT.ToString) And _
-					(Color(2).ToUpper() = READ_END_DAT.ToString) And _
+				If ((Color(0).ToUpper() = READ_END_DAT) And _
+					(Color(1).ToUpper() = READ_END_DAT) And _
+					(Color(2).ToUpper() = READ_END_DAT) And _
 					(judge = "FF")) Then
 					stop_flg = True
 					Exit Do
