@@ -694,7 +694,6 @@ Module Module2
     End Function
 
     Public Function PRINTER_MNTW_DotResistanceData(ByVal fname As String) As Boolean
-        Dim buf As Byte()
         ' Holds at most 2561 values (upper bound 2560). A surplus value or one outside 0..65535
         ' throws. The catch below then shows a message and returns False without sending anything.
         Dim data As UShort() = New UShort(2560) {}
@@ -788,7 +787,6 @@ Module Module2
     End Function
 
     Public Function PRINTER_MNTW_HeadCorrectionData(ByVal fname As String) As Boolean
-        Dim buf As Byte()
         ' Room for up to 15361 byte values from the file.
         Dim data As Byte() = New Byte(15360) {}
         Dim fs As Integer = 0
@@ -831,7 +829,6 @@ Module Module2
         Dim CMD1, CMD2 As String, ar As Integer, st As String
         Dim stBuff As Byte()
         Dim datBuff As Byte()
-        Dim fOfs As Integer
         CMD1 = "MNT_WT"
         CMD2 = "HEAD_COR"
         ' Here the zero fill happens before the header is built, so ar counts the data bytes
@@ -867,7 +864,6 @@ Module Module2
     End Function
 
     Public Function PRINTER_MNTW_DistortedCorrectionData(ByVal fname As String) As Boolean
-        Dim buf As Byte()
         ' Room for up to 80001 byte values from the file.
         Dim data As Byte() = New Byte(80000) {}
         Dim fs As Integer = 0
@@ -908,7 +904,6 @@ Module Module2
         Dim CMD1, CMD2 As String, ar As Integer, st As String
         Dim stBuff As Byte()
         Dim datBuff As Byte()
-        Dim fOfs As Integer
         CMD1 = "MNT_WT"
         CMD2 = "DIST_COR"
         ar = fs
@@ -953,7 +948,6 @@ Module Module2
     End Function
 
     Public Function PRINTER_TBLW_AllData(ByVal fname As String) As Boolean
-        Dim buf As Byte()
         Dim data As Byte() = New Byte(80000) {}
         Dim fs As Integer = 0
         Dim i, j As Integer
@@ -989,7 +983,6 @@ Module Module2
     End Function
 
     Public Function PRINTER_MNTW_MotorCorrectionData(ByVal fname As String) As Boolean
-        Dim buf As Byte()
         Dim data As UShort() = New UShort(360) {}
         Dim fs As Integer = 0
         Dim i, j As Integer
@@ -1102,7 +1095,7 @@ Module Module2
     End Function
 
     Public Function PRINTER_FW(ByVal fname As String) As Boolean
-        Dim buf(), data(), pad As Byte
+        Dim data(), pad As Byte
         Dim fs, i As Integer
         ' ReDim makes 10,240,001 elements. A firmware file has to fit in them together with up to
         ' 32 padding bytes.

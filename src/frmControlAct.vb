@@ -49,7 +49,6 @@ END_SUB:
                                  ByVal e As System.EventArgs) Handles Timer_PolResult.Tick
 
         Dim sFctResult As String
-        Dim abStSend(64) As Byte
         Dim iStsPos As Integer, sRes As String
 
         sFctResult = New String(vbNullChar, BUFFER_SIZE)

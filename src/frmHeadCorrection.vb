@@ -229,7 +229,6 @@ FILE_ERR:
 
     Private Sub cmdDRDLoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDRDLoad.Click
 
-        Dim GetData As Integer
         Dim PathFileName As String
         ' This is a SaveFileDialog because "Load" here means loading from the printer and saving
         ' the result to a file.

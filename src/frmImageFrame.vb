@@ -13,11 +13,8 @@ Friend Class frmImageFrame
 	End Sub
 
 	Private Sub frmImageFrame_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-		Dim Cancel As Boolean = eventArgs.Cancel
-		Dim UnloadMode As System.Windows.Forms.CloseReason = eventArgs.CloseReason
-		' Clears the picture; Cancel is written back unchanged, so closing proceeds.
+		' Clears the picture; closing proceeds.
 		PictureBox1.Image = Nothing
-		eventArgs.Cancel = Cancel
 	End Sub
 
 

@@ -6,7 +6,6 @@ Friend Class frmMain
     '
 
     Private Sub frmMain_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
-        Dim PN As Object
         Dim pPort, pnam As String
         Dim D As Short
 
@@ -53,7 +52,6 @@ Friend Class frmMain
                         End If
                     End If
                 Next
-                PN = PrinterNum
                 D = 0
                 If (PrinterNum = 0) Then
                     D = MsgBox("A usable printer is not connected or the power is not on.", MsgBoxStyle.AbortRetryIgnore)

@@ -61,7 +61,6 @@ PrinterError:
     ''' controls only through Get, Open, Leave and Enter.
     ''' </summary>
     Private Sub cmdSetup_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSetup.Click
-        Dim errFlg As Boolean = 0
         Dim PA As Short
         Dim CA As Short
         Dim TA As Short

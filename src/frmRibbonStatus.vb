@@ -5,7 +5,6 @@ Friend Class frmRibbonStatus
     Private Const Title As String = "Ribbon Status"
 
     Private Sub cmdGet_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdGet.Click
-        Dim buf As String = New String(vbNullChar, 255)
         Dim c As Integer
         Dim y, m, cy As Byte
         Dim len As Integer

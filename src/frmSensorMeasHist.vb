@@ -180,7 +180,6 @@ err_handler:
         Dim Result As Long
         Dim retOuput As Boolean
         Dim fname As String
-        Dim Color As Byte
         Dim Color2 As String
         Dim idx As Byte
 
@@ -190,13 +189,10 @@ err_handler:
         FileOpen(1, fname, OpenMode.Binary)
         For idx = BMP_Y To BMP_C
             If idx = BMP_Y Then
-                Color = 1
                 Color2 = "00000001"
             ElseIf idx = BMP_M Then
-                Color = 1
                 Color2 = "00000002"
             Else
-                Color = 1
                 Color2 = "00000003"
             End If
             HostCmd = ChrW(27) & "PMNT_RD" & "BMP_HEAD_ASCII  " & "00000008" & Color2

@@ -115,14 +115,10 @@ Partial Friend Class frmSensorMonitor
     End Sub
 
     Private Sub frmSensorMonitor_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        Dim Cancel As Boolean = eventArgs.Cancel
-        Dim UnloadMode As System.Windows.Forms.CloseReason = eventArgs.CloseReason
-        ' This stops further ticks once closing starts and closes an open log. Cancel is passed
-        ' back unchanged, so the close is never blocked here.
+        ' This stops further ticks once closing starts and closes an open log. The close is never
+        ' blocked here.
         Timer_Sampling.Enabled = False
         CloseCsvFile()
-
-        eventArgs.Cancel = Cancel
     End Sub
 
     Private Sub Timer_Sampling_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer_Sampling.Tick
@@ -206,7 +202,6 @@ Partial Friend Class frmSensorMonitor
         Dim RipponMaxLevel As Integer
         Dim RipponMinLevel As Integer
         Dim RipponColor As String
-        Dim RipponPanel As String
 
         numHeadTmperature = ExtractionTMP(SInfo, 1)
         numMediaTmperature = ExtractionTMP(SInfo, 2)
@@ -232,7 +227,6 @@ Partial Friend Class frmSensorMonitor
         RipponMaxLevel = 0
         RipponMinLevel = 9999
         RipponColor = ""
-        RipponPanel = ""
         RibonPanel = "---"
 
         ' These comparisons use <=, so on a tie the later colour wins. Equal red and blue levels

@@ -96,16 +96,10 @@ End Sub
 ''' Stops polling before the controls are disposed.
 ''' </summary>
 Private Sub frmSensorMonitorC_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-	Dim Cancel As Boolean = eventArgs.Cancel
-	Dim UnloadMode As System.Windows.Forms.CloseReason = eventArgs.CloseReason
 
 
 	'Timer停止
 	Timer_Monitor.Enabled = False
-	
-	
-
-	eventArgs.Cancel = Cancel
 End Sub
 	
 

@@ -93,8 +93,6 @@ Friend Class frmUseSerialNo
 
         Dim idx1 As Integer
         Dim idx2 As Integer
-        Dim msgtxt As String
-        Dim msgorg As String
 
         Dim str1 As String
         Dim dep() As String
