@@ -90,8 +90,7 @@ L0:
 
         sbuf = PREFIX2 & recData.ContentsString()
         _Write(sbuf)
-        Dim len As Integer = sbuf.Length
-        Return len
+        Return sbuf.Length
     End Function
 
     Public Function WriteLogRecordWithTimeStamp(ByRef recData As CX2Protocol.LogRecordStruct, ByVal elapseMsec As Integer) As Integer
@@ -109,8 +108,7 @@ L0:
         Dim sec As Double = elapseMsec / 1000
         sbuf = PREFIX2 & sec.ToString("0.000", Globalization.CultureInfo.InvariantCulture) & "," & recData.ContentsString()
         _Write(sbuf)
-        Dim len As Integer = sbuf.Length
-        Return len
+        Return sbuf.Length
     End Function
 
 
@@ -125,8 +123,7 @@ L0:
 
         sbuf = PREFIX2 & recData.ContentsStringShrink()
         _Write(sbuf)
-        Dim len As Integer = sbuf.Length
-        Return len
+        Return sbuf.Length
     End Function
 
 

@@ -53,9 +53,8 @@ Public Module CX2Protocol
     Private Function Convert_byteToString(ByRef srcData() As Byte, ByVal pos As Integer, ByVal size As Integer) As String
         Dim tmp(size - 1) As Byte
         Array.Copy(srcData, pos, tmp, 0, size)
-        Dim dstStr1 As String = System.Text.Encoding.GetEncoding(65001).GetString(tmp)
         ' Carriage returns become NUL, so a CR inside the field does not reach the CSV row.
-        Return Replace(dstStr1, vbCr, Chr(0))
+        Return Replace(System.Text.Encoding.GetEncoding(65001).GetString(tmp), vbCr, Chr(0))
     End Function
     ''' <summary>
     ''' Reads the field as a big-endian UInt64 and prints 16 hex digits without a prefix. size must

@@ -61,10 +61,8 @@ Public Class DlgMonitorConfig
     End Property
 
     Public Function GetOutputName() As String
-        Dim ret As String
         Dim ind As Integer
         Dim tmp As String
-        Dim today As String
 
         ' Search an upper-case copy so the position test ignores case.
         tmp = sFileName.ToUpper
@@ -73,15 +71,13 @@ Public Class DlgMonitorConfig
 
         If ind >= 0 Then
             'has $DATE
-            today = Format(Now, "yyyyMMdd-HHmm")
-            tmp = Replace(tmp, "$DATE", today, Compare:=CompareMethod.Text)
+            tmp = Replace(tmp, "$DATE", Format(Now, "yyyyMMdd-HHmm"), Compare:=CompareMethod.Text)
         Else
             'does not have $DATE
             tmp = sFileName
         End If
 
-        ret = sFilePath & "\" & tmp
-        Return ret
+        Return sFilePath & "\" & tmp
     End Function
 
     Private Sub DlgMonitorConfig_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load

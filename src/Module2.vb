@@ -421,11 +421,9 @@ Module Module2
         Dim r As Boolean
         Dim CMD1, CMD2, cmd As String
         Dim ar As Integer
-        Dim getLast As String
         ' A single trailing CR is dropped before the length is measured. An empty string gives
         ' length 0 and sends only CR, NUL and the spaces.
-        getLast = Right(serial, 1)
-        If getLast = vbCr Then
+        If Right(serial, 1) = vbCr Then
             Len_serial = Len(serial) - 1
         Else
             Len_serial = Len(serial)
@@ -449,9 +447,7 @@ Module Module2
         Dim r As Boolean
         Dim CMD1, CMD2, cmd As String
         Dim ar As Integer
-        Dim getLast As String
-        getLast = Right(productName, 1)
-        If getLast = vbCr Then
+        If Right(productName, 1) = vbCr Then
             Len_productName = Len(productName) - 1
         Else
             Len_productName = Len(productName)
@@ -473,9 +469,7 @@ Module Module2
         Dim r As Boolean
         Dim CMD1, CMD2, cmd As String
         Dim ar As Integer
-        Dim getLast As String
-        getLast = Right(serial, 1)
-        If getLast = vbCr Then
+        If Right(serial, 1) = vbCr Then
             Len_serial = Len(serial) - 1
         Else
             Len_serial = Len(serial)
@@ -497,9 +491,7 @@ Module Module2
         Dim r As Boolean
         Dim CMD1, CMD2, cmd As String
         Dim ar As Integer
-        Dim getLast As String
-        getLast = Right(lotNo, 1)
-        If getLast = vbCr Then
+        If Right(lotNo, 1) = vbCr Then
             Len_lotNo = Len(lotNo) - 1
         Else
             Len_lotNo = Len(lotNo)

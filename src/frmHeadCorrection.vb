@@ -234,7 +234,6 @@ FILE_ERR:
         ' the result to a file.
         Dim FS As New SaveFileDialog
         Dim ReadData(8192) As Byte
-        Dim enc As System.Text.Encoding
         Dim GetLen As Integer
         Dim temp As UShort
         Dim i As Integer
@@ -261,10 +260,9 @@ FILE_ERR:
         frmMain.StatusStrip1.Update()
         Me.Update()
 
-        enc = System.Text.Encoding.GetEncoding("Shift_JIS")
         ' With append set to False, the chosen file is truncated here, before the printer is asked
         ' for anything.
-        Dim writeFS As New System.IO.StreamWriter(PathFileName, False, enc)
+        Dim writeFS As New System.IO.StreamWriter(PathFileName, False, System.Text.Encoding.GetEncoding("Shift_JIS"))
 
         ' ReadData(8192) has 8193 elements, because the bound is the upper index, and that whole
         ' length is passed as the limit. The return value is used as a byte count, and a negative
@@ -351,7 +349,6 @@ FILE_ERR:
         Dim PathFileName As String
         Dim FS As New SaveFileDialog
         Dim ReadData(8192) As Byte
-        Dim enc As System.Text.Encoding
         Dim pageNum As Integer
         Dim GetLen As Integer
         Dim line As Integer
@@ -377,8 +374,7 @@ FILE_ERR:
         frmMain.StatusStrip1.Update()
         Me.Update()
 
-        enc = System.Text.Encoding.GetEncoding("Shift_JIS")
-        Dim writeFS As New System.IO.StreamWriter(PathFileName, False, enc)
+        Dim writeFS As New System.IO.StreamWriter(PathFileName, False, System.Text.Encoding.GetEncoding("Shift_JIS"))
 
         pageNum = 0
         Do
@@ -467,7 +463,6 @@ FILE_ERR:
         Dim PathFileName As String
         Dim FS As New SaveFileDialog
         Dim ReadData(8192) As Byte
-        Dim enc As System.Text.Encoding
         Dim pageNum As Integer
         Dim GetLen As Integer
         Dim line As Integer
@@ -493,8 +488,7 @@ FILE_ERR:
         frmMain.StatusStrip1.Update()
         Me.Update()
 
-        enc = System.Text.Encoding.GetEncoding("Shift_JIS")
-        Dim writeFS As New System.IO.StreamWriter(PathFileName, False, enc)
+        Dim writeFS As New System.IO.StreamWriter(PathFileName, False, System.Text.Encoding.GetEncoding("Shift_JIS"))
 
         pageNum = 0
         Do

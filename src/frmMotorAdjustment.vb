@@ -161,7 +161,6 @@ FileOpenError:
         Dim RecCNT As Integer
         Dim ComBuf(&H2000) As Byte
         Dim buf1 As UInt16
-        Dim CHR2 As Text.Encoding
 
         With Dialog1
 
@@ -187,9 +186,8 @@ FileOpenError:
             frmMain.StatusStrip1.Update()
             Me.Update()
 
-            CHR2 = System.Text.Encoding.GetEncoding("Shift_JIS")
             ' False overwrites any existing file. The file is written in Shift_JIS.
-            strm = New System.IO.StreamWriter(FileNameR, False, CHR2)
+            strm = New System.IO.StreamWriter(FileNameR, False, System.Text.Encoding.GetEncoding("Shift_JIS"))
             ' Nine blocks, numbered 0 to 8, are read. Each becomes one line of the file.
             For CNT = 0 To 8
                 RecCNT = PRINTER_MNTR_MotorCorrectionData(CNT, ComBuf, UBound(ComBuf) + 1)

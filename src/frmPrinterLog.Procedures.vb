@@ -755,10 +755,7 @@ exit_F:
 
         Label_MonInterval.Text = sMonPrmInterval.ToString() & " msec"
 
-        Dim filename As String
-        filename = sMonPrmFilepath & "\" & sMonPrmFilename
-
-        TextBox_OutputFilename.Text = System.IO.Path.GetFullPath(filename)
+        TextBox_OutputFilename.Text = System.IO.Path.GetFullPath(sMonPrmFilepath & "\" & sMonPrmFilename)
     End Sub
 
     Private Sub Timer_MonLED_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_MonLED.Tick

@@ -843,7 +843,6 @@ end_proc:
     '
 	Private Function WriteToFile(ByRef lineNum As Integer, ByRef dataTbl() As Integer) As Integer
 		' file open flag check
-		Dim sTmp As String
 
         ' The file is opened on the first record of a run. A value of -1 after a failed open
         ' blocks further attempts until bOpened is reset to 0 after a completed read.
@@ -858,12 +857,11 @@ end_proc:
 		If (bOpened = 1) Then
             ' Str puts a leading space before non-negative numbers, e.g. " 12, 500, 100, 800, 2".
             ' Lines end with a carriage return only.
-            sTmp = Str(lineNum) & "," & _
+            sw.Write(Str(lineNum) & "," & _
             Str(dataTbl(0)) & "," & _
             Str(dataTbl(1)) & "," & _
             Str(dataTbl(2)) & "," & _
-            Str(dataTbl(3)) & vbCr
-            sw.Write(sTmp)
+            Str(dataTbl(3)) & vbCr)
         End If
 		
 		Return (-1)
