@@ -86,7 +86,7 @@ Partial Public Class frmPrinterLog
         ' FWのLog取得要求
         If PRINTER_ERR_LOG_RequetRecord() Then
             ' LogRecordの全項目を取得して表示
-            sCurRecPos = -1        ' -1を指定すればFWに実体を持つカレントログを取得
+            sCurRecPos = REQ_CURRENT_LOG        ' -1を指定すればFWに実体を持つカレントログを取得
             ' -1 must follow PRINTER_ERR_LOG_RequetRecord. It reads back the record that request
             ' just made. sCurRecPos -1 also means any later selector value counts as a change.
             Log_QueryRec(sCurRecPos)
@@ -310,7 +310,7 @@ exit_F:
             DispLogRecord(logData)
 
             ' -1 is not a position in the selector, so the selector is left where it is.
-            If recNum <> -1 Then
+            If recNum <> REQ_CURRENT_LOG Then
                 RecSelecter.Value = recNum
             End If
         Else
@@ -557,7 +557,7 @@ exit_F:
         End If
 
         ' send log query
-        If Not PRINTER_ERR_LOG_QueryDetailLog(-1, sReceivedData, BUFFER_SIZE) Then
+        If Not PRINTER_ERR_LOG_QueryDetailLog(REQ_CURRENT_LOG, sReceivedData, BUFFER_SIZE) Then
             MsgBox("Error in send log query command.")
             GoTo exit_F
         End If

@@ -1155,7 +1155,7 @@ Partial Class frmPrinterLog
         Me.Label17.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Label17.Location = New System.Drawing.Point(446, 65)
         Me.Label17.Name = "Label17"
-        Me.Label17.Size = New System.Drawing.Size(LOG_MSG_HEAD_SIZE, 12)
+        Me.Label17.Size = New System.Drawing.Size(32, 12)
         Me.Label17.TabIndex = 0
         Me.Label17.Text = "Right"
         Me.Label17.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -1264,7 +1264,7 @@ Partial Class frmPrinterLog
         Me.Label115.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Label115.Location = New System.Drawing.Point(268, 67)
         Me.Label115.Name = "Label115"
-        Me.Label115.Size = New System.Drawing.Size(LOG_MSG_HEAD_SIZE, 12)
+        Me.Label115.Size = New System.Drawing.Size(32, 12)
         Me.Label115.TabIndex = 0
         Me.Label115.Text = "Right"
         '
@@ -1325,7 +1325,7 @@ Partial Class frmPrinterLog
         Me.Label104.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Label104.Location = New System.Drawing.Point(249, 86)
         Me.Label104.Name = "Label104"
-        Me.Label104.Size = New System.Drawing.Size(LOG_MSG_HEAD_SIZE, 12)
+        Me.Label104.Size = New System.Drawing.Size(32, 12)
         Me.Label104.TabIndex = 0
         Me.Label104.Text = "Color"
         Me.Label104.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -1964,7 +1964,7 @@ Partial Class frmPrinterLog
         Me.GroupBox8.Controls.Add(Me.Label8)
         Me.GroupBox8.Controls.Add(Me.Label67)
         Me.GroupBox8.ForeColor = System.Drawing.SystemColors.HotTrack
-        Me.GroupBox8.Location = New System.Drawing.Point(14, LOG_MSG_HEAD_SIZE)
+        Me.GroupBox8.Location = New System.Drawing.Point(14, 32)
         Me.GroupBox8.Name = "GroupBox8"
         Me.GroupBox8.Size = New System.Drawing.Size(422, 83)
         Me.GroupBox8.TabIndex = 1
@@ -2131,7 +2131,7 @@ Partial Class frmPrinterLog
         Me.Label_TimeStamp.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Label_TimeStamp.Location = New System.Drawing.Point(19, 107)
         Me.Label_TimeStamp.Name = "Label_TimeStamp"
-        Me.Label_TimeStamp.Size = New System.Drawing.Size(117, LOG_MSG_HEAD_SIZE)
+        Me.Label_TimeStamp.Size = New System.Drawing.Size(117, 32)
         Me.Label_TimeStamp.TabIndex = 0
         Me.Label_TimeStamp.Text = "Label1"
         Me.Label_TimeStamp.TextAlign = System.Drawing.ContentAlignment.MiddleCenter

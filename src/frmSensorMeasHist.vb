@@ -180,7 +180,7 @@ err_handler:
         Dim Result As Long
         Dim retOuput As Boolean
         Dim fname As String
-        Dim Color2 As String
+        Dim colorArg As String
         Dim idx As Byte
 
         fname = FileName & "_bmp_hd.dat"
@@ -189,13 +189,13 @@ err_handler:
         FileOpen(1, fname, OpenMode.Binary)
         For idx = BMP_Y To BMP_C
             If idx = BMP_Y Then
-                Color2 = "00000001"
+                colorArg = "00000001"
             ElseIf idx = BMP_M Then
-                Color2 = "00000002"
+                colorArg = "00000002"
             Else
-                Color2 = "00000003"
+                colorArg = "00000003"
             End If
-            HostCmd = ChrW(27) & "PMNT_RD" & "BMP_HEAD_ASCII  " & "00000008" & Color2
+            HostCmd = ChrW(27) & "PMNT_RD" & "BMP_HEAD_ASCII  " & "00000008" & colorArg
             Result = Cx2Stat.CvGetCommandEX(CvPort, HostCmd, Len(HostCmd), ReadBuffer, BUFFER_SIZE)
             If Result < 0 Then
                 MsgBox("読込みエラー")
@@ -218,31 +218,31 @@ err_handler:
     Private Function GetBmpCheckSum() As Long
         Dim Result As Long
         Dim idx As Byte
-        Dim Color As Byte
-        Dim Color2 As Byte
-        Dim offset As Byte
+        Dim sectionCode As Byte
+        Dim tateCode As Byte
+        Dim yokoCode As Byte
         Dim retOutput As Boolean
         Dim HostCmd As String
-        Dim Color3 As String
+        Dim colorArg As String
 
         For idx = BMP_Y To BMP_C
             If idx = BMP_Y Then
-                offset = 1
-                Color2 = 2 '(2 = BMP_CHKSUM_Y_TATE)
-                Color3 = "00000001"
+                yokoCode = BMP_CHKSUM_Y_YOKO
+                tateCode = BMP_CHKSUM_Y_TATE
+                colorArg = "00000001"
             ElseIf idx = BMP_M Then
-                offset = 3
-                Color2 = 4 '(4 = BMP_CHKSUM_M_TATE)
-                Color3 = "00000002"
+                yokoCode = BMP_CHKSUM_M_YOKO
+                tateCode = BMP_CHKSUM_M_TATE
+                colorArg = "00000002"
             Else
-                offset = 5
-                Color2 = 6 '(6 = BMP_CHKSUM_C_TATE)
-                Color3 = "00000003"
+                yokoCode = BMP_CHKSUM_C_YOKO
+                tateCode = BMP_CHKSUM_C_TATE
+                colorArg = "00000003"
             End If
 
 
-            HostCmd = ChrW(27) & "PMNT_RD" & "BMP_CS_YOKO_ASC " & "00000008" & Color3
-            Color = offset
+            HostCmd = ChrW(27) & "PMNT_RD" & "BMP_CS_YOKO_ASC " & "00000008" & colorArg
+            sectionCode = yokoCode
             ' A reply of 2048 characters or more is taken to continue. The next request then uses
             ' the YOKO2 command and code 7, which writes no section label, so the rest follows
             ' under the same section.
@@ -253,26 +253,26 @@ err_handler:
                     MsgBox("読込みエラー")
                     GoTo err_handler
                 End If
-                retOutput = FileOutBmpChkSum(Color, Result)
+                retOutput = FileOutBmpChkSum(sectionCode, Result)
                 If retOutput = False Then
                     GoTo err_handler
                 End If
                 If Result < 2048 Then
                     Exit Do
                 End If
-                Color = 7
-                HostCmd = ChrW(27) & "PMNT_RD" & "BMP_CS_YOKO2_ASC" & "00000008" & Color3
+                sectionCode = BMP_CHKSUM_CONTINU
+                HostCmd = ChrW(27) & "PMNT_RD" & "BMP_CS_YOKO2_ASC" & "00000008" & colorArg
 
             Loop
 
             ' CboÌR}h
-            HostCmd = ChrW(27) & "PMNT_RD" & "BMP_CS_TATE_ASC " & "00000008" & Color3
+            HostCmd = ChrW(27) & "PMNT_RD" & "BMP_CS_TATE_ASC " & "00000008" & colorArg
             Result = Cx2Stat.CvGetCommandEX(CvPort, HostCmd, Len(HostCmd), ReadBuffer, BUFFER_SIZE)
             If Result < 0 Then
                 MsgBox("読込みエラー")
                 GoTo err_handler
             End If
-            retOutput = FileOutBmpChkSum(Color2, Result)
+            retOutput = FileOutBmpChkSum(tateCode, Result)
             If retOutput = False Then
                 GoTo err_handler
             End If
@@ -730,7 +730,7 @@ err_handler:
         Do
 			
 			' A fresh zeroed buffer for every block.
-			ReDim ReadBuffer_(4096)
+			ReDim ReadBuffer_(BUFFER_SIZE)
 			
             If (stop_flg = True) Then
 				GoTo end_proc
