@@ -54,7 +54,7 @@ Public Module CX2Protocol
         Dim tmp(size - 1) As Byte
         Array.Copy(srcData, pos, tmp, 0, size)
         ' Carriage returns become NUL, so a CR inside the field does not reach the CSV row.
-        Return Replace(System.Text.Encoding.GetEncoding(65001).GetString(tmp), vbCr, Chr(0))
+        Return Replace(System.Text.Encoding.UTF8.GetString(tmp), vbCr, Chr(0))
     End Function
     ''' <summary>
     ''' Reads the field as a big-endian UInt64 and prints 16 hex digits without a prefix. size must

@@ -46,7 +46,7 @@ Module Module2
         ' The command is encoded as UTF-8, but callers pass its character count as dwCmdLen. The
         ' two agree only while the command is ASCII. Headers from SetCommandStr are ASCII, and any
         ' text appended to them has to be ASCII as well.
-        Dim cmdByte As Byte() = System.Text.Encoding.GetEncoding(65001).GetBytes(Cmd)
+        Dim cmdByte As Byte() = System.Text.Encoding.UTF8.GetBytes(Cmd)
         ' The array is pinned so its address stays fixed while the native call reads from it. It
         ' is unpinned as soon as the call returns.
         Dim h As GCHandle = GCHandle.Alloc(cmdByte, GCHandleType.Pinned)

@@ -229,7 +229,7 @@ Public Class frmColorSensorAdjustment
         If PRINTER_CNTRL_MeasDiameter() = False Then
             MsgBox("Printer not responding")
         Else
-            MsgBoxAuto("Send request message.", 1, 0)
+            MsgBoxAuto("Send request message.", 1, vbOKOnly)
         End If
 
         Button_RibonStatus.Enabled = True

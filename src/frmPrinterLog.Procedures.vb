@@ -205,7 +205,7 @@ Partial Public Class frmPrinterLog
                 retMsg = "Abort... "
             End If
             displayMsg = retMsg & "   Wrote " & ActCnt.ToString & " record(s)"
-            MsgBoxAuto(displayMsg, 1, 0)
+            MsgBoxAuto(displayMsg, 1, vbOKOnly)
 exit_F:
             Erase sReceivedData
         End If
@@ -314,7 +314,7 @@ exit_F:
                 RecSelecter.Value = recNum
             End If
         Else
-            MsgBoxAuto("No log data.", 1, 0)
+            MsgBoxAuto("No log data.", 1, vbOKOnly)
             ' This raises ValueChanged unless the caller detached it. With numOfRec 0 the handler
             ' only keeps the value at 0.
             RecSelecter.Value = 0
@@ -586,7 +586,7 @@ exit_F:
                 ' data rows.
                 If sMonMeasCount >= sMonPrmRepeatTime Then
                     displayMsg = "Completed!"
-                    MsgBoxAuto(displayMsg, 2, 0)
+                    MsgBoxAuto(displayMsg, 2, vbOKOnly)
                     GoTo exit_F
                 End If
             Case DlgMonitorConfig.MonRepeatType.Time
@@ -597,7 +597,7 @@ exit_F:
                 Label_MonTime.Text = repeatTime.ToString() & "/" & sMonPrmRepeatTime.ToString() & " sec"
                 If repeatTime >= sMonPrmRepeatTime Then
                     displayMsg = "Completed!"
-                    MsgBoxAuto(displayMsg, 2, 0)
+                    MsgBoxAuto(displayMsg, 2, vbOKOnly)
                     GoTo exit_F
                 End If
             Case Else
@@ -636,7 +636,7 @@ exit_F:
         If Not csvMonLogFile.Open() Then
             Dim displayMsg As String
             displayMsg = "File open error. (" & csvMonLogFile.Filename & ")"
-            MsgBoxAuto(displayMsg, 3, 0)
+            MsgBoxAuto(displayMsg, 3, vbOKOnly)
             GoTo exit_F
         End If
 

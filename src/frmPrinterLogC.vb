@@ -150,7 +150,7 @@ Public Class frmPrinterLogC
             dispMsg = "Abort... "
         End If
         dispMsg = dispMsg & "   Wrote " & recCount.ToString & " record(s)"
-        MsgBoxAuto(dispMsg, 1, 0)
+        MsgBoxAuto(dispMsg, 1, vbOKOnly)
 
 ReleaseBuffer:
         recBuf = Nothing
@@ -238,7 +238,7 @@ ReturnFalse:
             End If
         Else
             dispMsg = "No log data."
-            MsgBoxAuto(dispMsg, 1, 0)
+            MsgBoxAuto(dispMsg, 1, vbOKOnly)
             ' On an empty log the selector shows 0, which lies within the designer's range.
             RecSelecter.Value = 0
             GoTo ReturnFalse

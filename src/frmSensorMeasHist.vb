@@ -430,7 +430,7 @@ err_handler:
     End Sub
 
     Private Function GetCommandEX_Net(ByVal lPortNum As Integer, ByVal Cmd As String, ByVal dwCmdLen As Integer, ByRef rb() As Byte, ByVal dwRetBuffSize As Integer) As Integer
-        Dim arrayCmd As Byte() = System.Text.Encoding.GetEncoding(65001).GetBytes(Cmd)
+        Dim arrayCmd As Byte() = System.Text.Encoding.UTF8.GetBytes(Cmd)
         Dim handleCmd As GCHandle = GCHandle.Alloc(arrayCmd, GCHandleType.Pinned)
         Dim pCmd As Integer = handleCmd.AddrOfPinnedObject().ToInt64
         Dim ret As Integer = Cx2Stat.CvGetCommandEX_(lPortNum, pCmd, dwCmdLen, rb.ToString(), dwRetBuffSize)

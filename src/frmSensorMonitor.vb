@@ -47,7 +47,7 @@ Partial Friend Class frmSensorMonitor
         Me.Text = Title
         ' Sampling starts at 100 ms, matching the trackbar's initial value 2 × 50 ms and the
         ' "100ms" shown in the text box.
-        Timer_Sampling.Interval = NumOfGraphData
+        Timer_Sampling.Interval = 100
         Timer_Sampling.Enabled = False
         numHeadTmperature = 0
         numMediaTmperature = 0

@@ -192,7 +192,7 @@ Public Module Cx2Stat
         If Not IsOpen(port) OrElse Not ParseCommand(Left(cmd, cmdLen), group, item, payload) Then Return False
         If group = "CNTRL" Then Return True
         If group <> "MNT_WT" Then Return False
-        Dim value As String = payload.Split(ChrW(13), ChrW(0))(0)
+        Dim value As String = payload.Split(ControlChars.Cr, ControlChars.NullChar)(0)
         Select Case item
             Case "PRINTER_ID_SET" : item = "SERIAL_NUMBER"
             Case "PANEL_POS" : item = "PANEL_POS_RES" : value = "PPS=" & value & ";"
