@@ -30,7 +30,7 @@ Friend Class frmUseSerialNo
     Private Sub Button_Get_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Button_Get.Click
 
         Dim RetItemData As String
-        Dim Value1 As Integer
+        Dim replyLen As Integer
         ' The buffer is 128 characters to match the size passed to the read call.
         RetItemData = New String(Chr(0), 128)
 
@@ -39,11 +39,11 @@ Friend Class frmUseSerialNo
         Button_Set.Enabled = False
 
         ' 直接BIOSを叩く
-        Value1 = PRINTER_MNT_RD_GetUSBiSerial(RetItemData, 128)
+        replyLen = PRINTER_MNT_RD_GetUSBiSerial(RetItemData, 128)
 
         ' A result of 1 or less counts as no reply. Any reply not starting with "01", including
         ' "00", shows Disable.
-        If Value1 > 1 Then
+        If replyLen > 1 Then
             If Microsoft.VisualBasic.Left(RetItemData, 2) = SERIAL_USE_VAL Then
                 ComboBox_config.SelectedIndex = 0
             Else
