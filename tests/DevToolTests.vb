@@ -42,13 +42,13 @@ Public Class DevToolTests
                         form.Button_GetAdjustStatus.PerformClick()
                         Assert.True(form.Timer_PolColorSensResult.Enabled)
                         form.Button_RibonStatus.PerformClick()
-                        AdjustmentTests.Tick(form, "Timer_ColorRibonStatusResult_Tick", 1)
+                        AdjustmentTests.RunHandler(form, "Timer_ColorRibonStatusResult_Tick", 1)
                         Assert.Equal({"OK", "True"}, {form.Label_RibonStatus.Text, form.Timer_PolColorSensResult.Enabled.ToString()})
                     End Sub)
         Program.WriteState("CSNS_ADJ_RES=STS=2;")
         Program.Run(Sub()
                         form.Button_RibonStatus.PerformClick()
-                        AdjustmentTests.Tick(form, "Timer_ColorRibonStatusResult_Tick", 1)
+                        AdjustmentTests.RunHandler(form, "Timer_ColorRibonStatusResult_Tick", 1)
                         Assert.Equal({"Error", "True", "True"}, {form.Label_RibonStatus.Text, form.Button_RibonStatus.Enabled.ToString(), form.Button_MeasDiameter.Enabled.ToString()})
                     End Sub)
         Assert.Equal({"Printer not responding"}, Program.Messages)
@@ -68,7 +68,7 @@ Public Class DevToolTests
                         Next
                         form.TextBox_Type.Text = "3"
                         form.Button_Send.PerformClick()
-                        AdjustmentTests.Tick(form, "Timer_PolResult_Tick", 1)
+                        AdjustmentTests.RunHandler(form, "Timer_PolResult_Tick", 1)
                         Assert.Equal({"OK", "True"}, {form.Label_Result.Text, form.Button_Send.Enabled.ToString()})
                     End Sub)
         Assert.Equal({"Values are empty, or invalid values.", "Values are empty, or invalid values."}, Program.Messages)
@@ -109,7 +109,7 @@ Public Class DevToolTests
             Program.Run(Sub()
                             If name = "a.drd" Then form.cmdDRDWrite.PerformClick()
                             If name = "a.hcd" Then form.cmdHCDWrite.PerformClick()
-                            If name = "a.dcd" Then AdjustmentTests.Tick(form, "cmdDCDWrite_Click", 1)
+                            If name = "a.dcd" Then AdjustmentTests.RunHandler(form, "cmdDCDWrite_Click", 1)
                         End Sub)
         Next
         ' Dot resistance: header and 10 values of 2 bytes, 52 bytes filled to 64; the others: 10 bytes filled to 32.
@@ -122,7 +122,7 @@ Public Class DevToolTests
         Program.FileAnswer = folder & "b.drd"
         Program.Run(Sub()
                         form.cmdDRDWrite.PerformClick()
-                        AdjustmentTests.Tick(form, "cmdDCDWrite_Click", 1)
+                        AdjustmentTests.RunHandler(form, "cmdDCDWrite_Click", 1)
                     End Sub)
         Dim refused() As String = {"[Error] Illegal Data!! Index = 3 DATA = x", "Printer not responding"}
         Assert.Equal(refused.Concat(refused), Program.Messages)
@@ -133,7 +133,7 @@ Public Class DevToolTests
         Dim form As frmPageCountMonitor = Show(Function() New frmPageCountMonitor())
         Program.Run(Sub()
                         form.TrackBar_SamplingHz.Value = 4
-                        AdjustmentTests.Tick(form, "TrackBar_SamplingHz_Scroll", 1)
+                        AdjustmentTests.RunHandler(form, "TrackBar_SamplingHz_Scroll", 1)
                         form.Button_Start.PerformClick()
                         Assert.Equal({"200ms", "200"}, {form.TextBox_SamplingRate.Text, form.Timer_Monitor.Interval.ToString()})
                         form.Button_Stop.PerformClick()
